@@ -1,0 +1,79 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmDayReportImages
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmDayReportImages))
+        Me.MainTableBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.AnglersDiaryDataSet1 = New Sea_Angling_Tick_List.AnglersDiaryDataSet1
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer
+        Me.MainTableTableAdapter = New Sea_Angling_Tick_List.AnglersDiaryDataSet1TableAdapters.MainTableTableAdapter
+        CType(Me.MainTableBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AnglersDiaryDataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'MainTableBindingSource
+        '
+        Me.MainTableBindingSource.DataMember = "MainTable"
+        Me.MainTableBindingSource.DataSource = Me.AnglersDiaryDataSet1
+        '
+        'AnglersDiaryDataSet1
+        '
+        Me.AnglersDiaryDataSet1.DataSetName = "AnglersDiaryDataSet1"
+        Me.AnglersDiaryDataSet1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ReportViewer1.DocumentMapWidth = 30
+        ReportDataSource1.Name = "AnglersDiaryDataSet1_MainTable"
+        ReportDataSource1.Value = Me.MainTableBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "Sea_Angling_Tick_List.ReportDayWith Images.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(709, 341)
+        Me.ReportViewer1.TabIndex = 0
+        '
+        'MainTableTableAdapter
+        '
+        Me.MainTableTableAdapter.ClearBeforeFill = True
+        '
+        'FrmDayReportImages
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(709, 341)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "FrmDayReportImages"
+        Me.Text = "Sea Anglers Diary; Day Report With Images"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.MainTableBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AnglersDiaryDataSet1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents MainTableBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AnglersDiaryDataSet1 As Sea_Angling_Tick_List.AnglersDiaryDataSet1
+    Friend WithEvents MainTableTableAdapter As Sea_Angling_Tick_List.AnglersDiaryDataSet1TableAdapters.MainTableTableAdapter
+End Class

@@ -1,0 +1,4 @@
+Partial Class FrmDiary
+    Inherits System.Windows.Forms.Form
+
+End Class
