@@ -662,4 +662,77 @@ Partial Public Class FrmDiary
 
     End Sub
 
+    Private Sub BrowseSpeciesDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseSpeciesDatabaseToolStripMenuItem.Click, BrowseLocationDatabaseToolStripMenuItem.Click
+        ' One report form loads both the species and the location tables.
+        FrmReportBrowseSpecies.Show()
+    End Sub
+
+    Private Sub BrowseImagesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseImagesToolStripMenuItem.Click
+        FrmReportBrowseImages.Show()
+    End Sub
+
+    Private Sub OnlineHelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OnlineHelpToolStripMenuItem.Click, GettingStartedTutorialToolStripMenuItem.Click
+        FrmOnlineHelp.Show()
+    End Sub
+
+    Private Sub AdobeFileSharingAndReportViewingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdobeFileSharingAndReportViewingToolStripMenuItem.Click
+        ' The shell opens Adobe's Reader download page in the default browser.
+        Dim info As New ProcessStartInfo("http://get.adobe.com/reader/")
+        Process.Start(info)
+    End Sub
+
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        g_google2 = Me.SpeciesTextBox.Text
+        If g_google2 = "" Then MsgBox("No Species Selected in Species Box")
+        If g_google2 <> "" Then FrmPicSearch.ShowDialog()
+    End Sub
+
+    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
+
+        If CheckBox5.Checked = True Then
+            DateTextBox.BackColor = Color.PeachPuff
+        Else
+            DateTextBox.BackColor = Color.White
+        End If
+
+        If CheckBox5.Checked = True Then g_dates = Me.DateTextBox.Text
+
+        If CheckBox5.Checked = True Then
+            Button12.Visible = True
+        Else
+            Button12.Visible = False
+        End If
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        Me.DateTextBox.Text = g_dates
+    End Sub
+
+    Private Sub By_User_Define_1ToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles By_User_Define_1ToolStripButton.Click
+        Try
+            Me.MainTableTableAdapter.by_User_Define_1(Me.AnglersDiaryDataSet.MainTable, Userdefine1ToolStripTextBox.Text)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub By_user_Define_2ToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles By_user_Define_2ToolStripButton.Click
+        Try
+            Me.MainTableTableAdapter.by_user_Define_2(Me.AnglersDiaryDataSet.MainTable, UserDefine2ToolStripTextBox.Text)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The date tabs open date help. The text tabs open query help.
+    ''' </summary>
+    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click, PictureBox5.Click, PictureBox6.Click, PictureBox7.Click, PictureBox8.Click, PictureBox9.Click
+        DialogHelpSearchQueries.ShowDialog()
+    End Sub
+
+    Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.Click, PictureBox11.Click
+        DialogHelpDates.ShowDialog()
+    End Sub
+
 End Class

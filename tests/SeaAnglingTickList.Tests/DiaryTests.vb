@@ -1,0 +1,324 @@
+Public Class DiaryTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub RecordIsAddedEditedMovedDeletedAndSavedOnClose()
+        OnUi(Sub()
+                 Dim d = OpenDiary()
+                 d.BindingNavigatorAddNewItem.PerformClick()
+                 Enter(d.SpeciesTextBox, "Tope")
+                 d.MainTableBindingNavigatorSaveItem.PerformClick()
+                 Enter(d.DateTextBox, "2010-06-01")
+                 Enter(d.NotesTextBox, "off the pier")
+                 d.MainTableBindingNavigatorSaveItem.PerformClick()
+                 d.BindingNavigatorAddNewItem.PerformClick()
+                 Enter(d.DateTextBox, "2010-06-02")
+                 Enter(d.SpeciesTextBox, "Smoothhound")
+                 d.BindingNavigatorMovePreviousItem.PerformClick()
+                 Assert.Equal("Tope", d.SpeciesTextBox.Text)
+                 d.Close()
+             End Sub)
+        Assert.Equal({"You must enter a date for your record before you save it"}, Messages)
+        OnUi(Sub()
+                 Dim d = OpenDiary()
+                 Dim species = Column(d.AnglersDiaryDataSet.MainTable, "Species")
+                 Assert.Contains("Smoothhound", species)
+                 Assert.Equal("off the pier", d.AnglersDiaryDataSet.MainTable.Rows(species.IndexOf("Tope"))("Notes"))
+                 d.MainTableBindingSource.Position = species.IndexOf("Smoothhound")
+                 d.BindingNavigatorDeleteItem.PerformClick()
+                 d.MainTableBindingNavigatorSaveItem.PerformClick()
+                 d.Close()
+             End Sub)
+        OnUi(Sub() Assert.DoesNotContain("Smoothhound", Column(OpenDiary().AnglersDiaryDataSet.MainTable, "Species")))
+    End Sub
+
+    <Fact>
+    Public Sub SpeciesChosenInTheSpeciesDatabaseIsCopiedIntoTheRecord()
+        OnUi(Sub()
+                 Dim d = OpenDiary()
+                 d.BindingNavigatorAddNewItem.PerformClick()
+                 d.Button1.PerformClick()
+                 Dim s = MyProject.Forms.FrmSpecies
+                 Assert.True(s.Visible)
+                 s.BindingNavigatorAddNewItem.PerformClick()
+                 Enter(s.Species_NameTextBox, "Black Bream")
+                 Enter(s.HabitatTextBox, "Reefs and wrecks")
+                 Enter(s.BaitTextBox, "Squid strip")
+                 s.Image2PictureBox.Image = New Bitmap(4, 4)
+                 s.Button1.PerformClick()
+                 Pump()
+                 Raise(d, "Activated")
+                 Assert.Equal("Black Bream", d.SpeciesTextBox.Text)
+                 Assert.Equal("Reefs and wrecks", d.HabitatTextBox.Text)
+                 Assert.Equal("Squid strip", d.Preferred_FoodTextBox.Text)
+                 Assert.NotNull(d.Image_2PictureBox.Image)
+                 Assert.Equal("", g_species)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LocationChosenInTheLocationDatabaseIsCopiedAndItsDetailsOpenFromLabel1()
+        Dim number = ""
+        OnUi(Sub()
+                 Dim d = OpenDiary()
+                 d.BindingNavigatorAddNewItem.PerformClick()
+                 d.Button2.PerformClick()
+                 Dim l = MyProject.Forms.FrmLocation
+                 For Each area In {"Chesil Beach", "Portland Bill"}
+                     l.BindingNavigatorAddNewItem.PerformClick()
+                     Enter(l.Name_of_areaTextBox, area)
+                     Enter(l.CountyTextBox, "Dorset")
+                     l.LocationBindingNavigatorSaveItem.PerformClick()
+                 Next
+                 number = l.Record_NoTextBox.Text
+                 l.Button1.PerformClick()
+                 Pump()
+                 Raise(d, "Activated")
+                 Assert.StartsWith("Portland Bill , Dorset", d.LocationTextBox.Text)
+                 Assert.Equal(number, d.LocationRecNoTextBox.Text)
+                 d.Label1.Text = d.Label1.Text
+                 Raise(d.Label1, "Click")
+                 Pump()
+                 Assert.Equal(number, MyProject.Forms.FrmLocation.Record_NoTextBox.Text)
+                 Assert.Equal("Portland Bill", MyProject.Forms.FrmLocation.Name_of_areaTextBox.Text)
+                 MyProject.Forms.FrmLocation.Close()
+                 d.LocationRecNoTextBox.Text = ""
+                 Raise(d.Label1, "Click")
+             End Sub)
+        Assert.Equal({"This record was not entered using the 'Get location button' further details are not available"}, Messages)
+    End Sub
+
+    <Fact>
+    Public Sub RecordImageComesFromAFileOrTheClipboardAndIsDeleted()
+        OnUi(Sub()
+                 Dim d = OpenDiary()
+                 d.BindingNavigatorAddNewItem.PerformClick()
+                 Enter(d.DateTextBox, "2011-01-01")
+                 Dim picture = Path.Combine(WorkFolder, "catch.png")
+                 Using image As New Bitmap(6, 6)
+                     image.Save(picture, Imaging.ImageFormat.Png)
+                 End Using
+                 WhenFileAsked(picture)
+                 d.Button3.PerformClick()
+                 Assert.Equal(6, d.Image_1PictureBox.Image.Width)
+                 Clipboard.SetImage(New Bitmap(8, 8))
+                 d.Button5.PerformClick()
+                 Assert.NotNull(d.Image_1PictureBox.Image)
+                 d.Button4.PerformClick()
+                 Assert.Null(d.Image_1PictureBox.Image)
+                 d.Button4.PerformClick()
+             End Sub)
+        Assert.Equal("Are you sure you want to overwrite the current image?", Messages.First())
+        Assert.Equal("You are trying to delete 'nothing'", Messages.Last())
+    End Sub
+
+    <Fact>
+    Public Sub TickedValuesAreCarriedToAnotherRecord()
+        OnUi(Sub()
+                 Dim d = OpenDiary()
+                 d.BindingNavigatorAddNewItem.PerformClick()
+                 d.LocationTextBox.Text = "Dungeness"
+                 d.BaitComboBox.Text = "Lugworm"
+                 d.Height_TideComboBox.Text = "5"
+                 d.StatetidetextComboBox.Text = "Flood"
+                 d.Wind_speedComboBox.Text = "Force 3"
+                 d.DateTextBox.Text = "2012-03-04"
+                 For Each box In {d.CheckBox1, d.CheckBox2, d.CheckBox3, d.CheckBox4, d.CheckBox5}
+                     box.Checked = True
+                 Next
+                 Assert.Equal(Color.PeachPuff, d.DateTextBox.BackColor)
+                 Assert.True(d.Button12.Visible)
+                 d.BindingNavigatorAddNewItem.PerformClick()
+                 For Each button In {d.Button7, d.Button6, d.Button8, d.Button9, d.Button12}
+                     button.PerformClick()
+                 Next
+                 Assert.Equal({"Dungeness", "Lugworm", "5", "Flood", "Force 3", "2012-03-04"},
+                              {d.LocationTextBox.Text, d.BaitComboBox.Text, d.Height_TideComboBox.Text, d.StatetidetextComboBox.Text, d.Wind_speedComboBox.Text, d.DateTextBox.Text})
+                 d.CheckBox5.Checked = False
+                 Assert.False(d.Button12.Visible)
+                 Assert.Equal(Color.White, d.DateTextBox.BackColor)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WeightComesFromTheSpinnersAndPersonalBestIsHighlighted()
+        OnUi(Sub()
+                 Dim d = OpenDiary()
+                 d.BindingNavigatorAddNewItem.PerformClick()
+                 Assert.False(d.Weight_lbNumericUpDown.Visible)
+                 Raise(d.Weight_lb_ozTextBox, "Enter")
+                 Assert.True(d.Weight_lbNumericUpDown.Visible)
+                 d.Weight_lbNumericUpDown.Value = 5
+                 d.Weight_ozNumericUpDown.Value = 3
+                 Raise(d.Weight_ozNumericUpDown, "Leave")
+                 Assert.Equal("5 lb 3 oz", d.Weight_lb_ozTextBox.Text)
+                 d.Personal_BestComboBox.Text = "Yes"
+                 Raise(d.Personal_BestComboBox, "SelectedIndexChanged")
+                 Assert.Equal(Color.Gold, d.Label4.BackColor)
+                 d.DateTimePicker1.Value = New Date(2013, 7, 8)
+                 Assert.Equal(d.DateTimePicker1.Text, d.DateTextBox.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UserDefinedFieldNameIsKeptForTheNextStart()
+        Try
+            OnUi(Sub()
+                     Dim d = OpenDiary()
+                     WhenShown(Of Form)(Sub(box)
+                                            box.Controls.OfType(Of TextBox)().First().Text = "Boat Name"
+                                            box.AcceptButton.PerformClick()
+                                        End Sub)
+                     Raise(d.Label6, "Click")
+                     Assert.Equal("Boat Name :", d.Label6.Text)
+                     d.Close()
+                     Pump()
+                     Assert.Equal("Boat Name :", OpenDiary().Label6.Text)
+                     Assert.Equal("By Boat Name", g_user1)
+                 End Sub)
+        Finally
+            File.Delete(Path.Combine(Bin, "define1.txt"))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EditedBaitListReloadsTheBaitCombo()
+        Dim list = Path.Combine(Bin, "baitList.txt")
+        Dim original = File.ReadAllText(list)
+        Try
+            OnUi(Sub()
+                     Dim d = OpenDiary()
+                     WhenShown(Of FrmEditBaitDropList)(Sub(f)
+                                                           f.TextBox1.Text = f.TextBox1.Text & "Razor Clam" & vbCrLf
+                                                           f.OK_Button.PerformClick()
+                                                       End Sub)
+                     d.EditBaitDropListToolStripMenuItem.PerformClick()
+                     Raise(d, "Activated")
+                     Assert.Contains("Razor Clam", d.BaitComboBox.Items.Cast(Of String)())
+                     Assert.Equal(1, d.BaitComboBox.Items.Cast(Of String)().Count(Function(b) b = "Lugworm"))
+                 End Sub)
+            Assert.Contains("Razor Clam", File.ReadAllLines(list))
+        Finally
+            File.WriteAllText(list, original)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EverySearchFindsItsRecordsAndNotTheOthers()
+        OnUi(Sub()
+                 Dim d = OpenDiary()
+                 Seed(d, "Date", New Date(2001, 5, 1), "Location", "Hurst Spit", "Species", "Bass", "Bait", "Peeler Crab", "Notes", "calm sea", "Personal Best", "Yes", "statetidetext", "Ebb", "UserDefine1", "Red Boat", "UserDefine2", "Night")
+                 Seed(d, "Date", New Date(2001, 5, 9), "Location", "Chesil", "Species", "Pollack", "Bait", "Ragworm", "Notes", "breaking waves", "Personal First", "Yes", "statetidetext", "Flood", "UserDefine1", "Blue Boat", "UserDefine2", "Day")
+                 Dim found = Function(button As ToolStripButton) As String
+                                 button.PerformClick()
+                                 Return String.Join(",", Column(d.AnglersDiaryDataSet.MainTable, "Species").Where(Function(s) s = "Bass" OrElse s = "Pollack"))
+                             End Function
+                 d.LocationToolStripTextBox.Text = "hurst%"
+                 Assert.Equal("Bass", found(d.By_LocationToolStripButton))
+                 d.SpeciesToolStripTextBox1.Text = "poll%"
+                 Assert.Equal("Pollack", found(d.BySpeciesToolStripButton1))
+                 d._dateToolStripTextBox.Text = "2001-05-09"
+                 Assert.Equal("Pollack", found(d.ByDateToolStripButton))
+                 d._dateToolStripTextBox1.Text = "2001-04-30"
+                 d.Date1ToolStripTextBox.Text = "2001-05-02"
+                 Assert.Equal("Bass", found(d.FromDateToDateToolStripButton))
+                 Assert.Equal("Bass", found(d.ByPersonalBestToolStripButton))
+                 Assert.Equal("Pollack", found(d.ByPersonalFirstToolStripButton1))
+                 d.BaitToolStripTextBox.Text = "%crab"
+                 Assert.Equal("Bass", found(d.ByBaitToolStripButton))
+                 d.NotesToolStripTextBox1.Text = "%breaking waves%"
+                 Assert.Equal("Pollack", found(d.ByNotesToolStripButton1))
+                 d.StatetidetextToolStripTextBox.Text = "ebb"
+                 Assert.Equal("Bass", found(d.ByStateTideToolStripButton))
+                 d.Userdefine1ToolStripTextBox.Text = "blue%"
+                 Assert.Equal("Pollack", found(d.By_User_Define_1ToolStripButton))
+                 d.UserDefine2ToolStripTextBox.Text = "night"
+                 Assert.Equal("Bass", found(d.By_user_Define_2ToolStripButton))
+                 Assert.Equal("Bass,Pollack", found(d.Get_All_RecordsToolStripButton))
+                 d._dateToolStripTextBox2.Text = "not a date"
+                 Assert.Equal("Bass,Pollack", found(d.ByDateToolStripButton1))
+             End Sub)
+        Assert.Single(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub QuestionMarksOpenTheSearchHelp()
+        OnUi(Sub()
+                 Dim d = OpenDiary()
+                 Dim opened As New List(Of String)
+                 For Each mark In {d.PictureBox4, d.PictureBox5, d.PictureBox6, d.PictureBox7, d.PictureBox8, d.PictureBox9, d.PictureBox10, d.PictureBox11}
+                     WhenShown(Of Form)(Sub(f)
+                                            opened.Add(f.GetType().Name)
+                                            f.Close()
+                                        End Sub)
+                     Raise(mark, "Click")
+                 Next
+                 Assert.Equal(Enumerable.Repeat("DialogHelpSearchQueries", 6).Concat({"DialogHelpDates", "DialogHelpDates"}), opened)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PictureSearchOpensForTheRecordsSpeciesOnly()
+        OnUi(Sub()
+                 Dim d = OpenDiary()
+                 d.BindingNavigatorAddNewItem.PerformClick()
+                 d.Button11.PerformClick()
+                 d.SpeciesTextBox.Text = "Conger Eel"
+                 Dim shown = False
+                 WhenShown(Of FrmPicSearch)(Sub(f)
+                                                shown = True
+                                                f.Close()
+                                            End Sub)
+                 d.Button11.PerformClick()
+                 Assert.True(shown)
+                 Assert.Equal("Conger Eel", g_google2)
+             End Sub)
+        Assert.Equal({"No Species Selected in Species Box"}, Messages)
+    End Sub
+
+    <Fact>
+    Public Sub HelpMenuOpensTheAboutBoxAndTheHelpWindow()
+        OnUi(Sub()
+                 Dim d = OpenDiary()
+                 Dim product = ""
+                 WhenShown(Of AboutBox1)(Sub(f)
+                                             product = f.LabelProductName.Text
+                                             f.OKButton.PerformClick()
+                                         End Sub)
+                 d.AboutAnglersDiaryToolStripMenuItem.PerformClick()
+                 Assert.Equal("Anglers Diary", product)
+                 d.OnlineHelpToolStripMenuItem.PerformClick()
+                 Assert.True(MyProject.Forms.FrmOnlineHelp.Visible)
+                 MyProject.Forms.FrmOnlineHelp.Close()
+                 d.GettingStartedTutorialToolStripMenuItem.PerformClick()
+                 Assert.True(MyProject.Forms.FrmOnlineHelp.Visible)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AdobeMenuItemOpensTheReaderPageInTheBrowser()
+        ' The desktop's opener, here a script that notes what it is asked to open.
+        Dim opener = Path.Combine(WorkFolderOrTemp(), "xdg-open")
+        Dim asked = opener & ".log"
+        File.WriteAllText(opener, "#!/bin/sh" & vbLf & "echo ""$1"" > """ & asked & """" & vbLf)
+        Process.Start("chmod", "+x """ & opener & """").WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", Path.GetDirectoryName(opener) & ":" & Environment.GetEnvironmentVariable("PATH"))
+        OnUi(Sub() OpenDiary().AdobeFileSharingAndReportViewingToolStripMenuItem.PerformClick())
+        Dim until = DateTime.Now.AddSeconds(10)
+        Do Until File.Exists(asked) OrElse DateTime.Now > until
+            Threading.Thread.Sleep(100)
+        Loop
+        Assert.Contains("adobe.com/reader", File.ReadAllText(asked))
+    End Sub
+
+    Private Shared Function WorkFolderOrTemp() As String
+        OnUi(Sub() Return)
+        Dim folder = Path.Combine(WorkFolder, "opener")
+        Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+End Class

@@ -1,0 +1,172 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Joins the tests to the program as it runs: one UI thread for every window (My.Forms keeps
+''' its default instances per thread), the SQL Server stand-in on a free port, and a working
+''' folder laid out as the Windows disk that the backup and re-install modules name.
+''' Message boxes are answered with MessageAnswer and their texts kept in Messages.
+''' </summary>
+Public Module Harness
+    Public ReadOnly Messages As New List(Of String)
+    Public MessageAnswer As DialogResult = DialogResult.OK
+    Public WorkFolder As String
+    Public ProgramFolder As String
+    Public ReadOnly Bin As String = AppDomain.CurrentDomain.BaseDirectory
+    Private uiControl As Control
+    Private standIn As Process
+
+    Private Sub Start()
+        If uiControl IsNot Nothing Then Return
+        WorkFolder = Path.Combine(Path.GetTempPath(), "anglers-" & Guid.NewGuid().ToString("N"))
+        ProgramFolder = Path.Combine(WorkFolder, "C:", "Program Files", "Example Vendor", "Anglers Diary")
+        Directory.CreateDirectory(ProgramFolder)
+        Environment.CurrentDirectory = WorkFolder
+        For Each name In {"backup.txt", "install.txt", "define1.txt", "define2.txt"}
+            File.Delete(Path.Combine(Bin, name))
+        Next
+        File.Copy(Path.Combine(Bin, "baitList.txt"), Path.Combine(ProgramFolder, "BaitList.txt"))
+
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim port = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
+        listener.Stop()
+        Dim root = Bin
+        Do Until Directory.Exists(Path.Combine(root, "stubs"))
+            root = Path.GetDirectoryName(root.TrimEnd("/"c))
+        Loop
+        Dim dll = Path.Combine(root, "stubs/SqlServerStandIn/bin/Release/net10.0/SqlServerStandIn.dll")
+        Dim scripts = String.Join(" ", {"AnglersDiary", "Species", "Location"}.Select(Function(n) """" & Path.Combine(Bin, n & ".sql") & """"))
+        standIn = Process.Start(New ProcessStartInfo("dotnet", $"""{dll}"" {port} ""{ProgramFolder}"" {scripts}") With {
+            .UseShellExecute = False, .RedirectStandardOutput = True})
+        Do
+            Dim line = standIn.StandardOutput.ReadLine()
+            If line Is Nothing Then Throw New Exception("the SQL Server stand-in did not start")
+            If line.Contains("listening") Then Exit Do
+        Loop
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() standIn.Kill()
+        For Each db In {"AnglersDiary", "Species", "Location"}
+            MySettings.Default(db & "ConnectionString") = $"Data Source=127.0.0.1,{port};Initial Catalog={db};User ID=angler;Password=angler"
+        Next
+
+        Dim started As New Threading.ManualResetEvent(False)
+        Dim ui As New Threading.Thread(
+            Sub()
+                uiControl = New Control()
+                uiControl.CreateControl()
+                Dim answerer As New Timer() With {.Interval = 50}
+                AddHandler answerer.Tick, AddressOf AnswerMessageBoxes
+                answerer.Start()
+                started.Set()
+                Application.Run()
+            End Sub)
+        ui.SetApartmentState(Threading.ApartmentState.STA)
+        ui.IsBackground = True
+        ui.Start()
+        started.WaitOne()
+    End Sub
+
+    ''' <summary>Runs the action on the UI thread and waits for it; its exception is thrown here.</summary>
+    Public Sub OnUi(action As Action)
+        Start()
+        Dim failure As Exception = Nothing
+        uiControl.Invoke(New MethodInvoker(
+            Sub()
+                Try
+                    action()
+                Catch ex As Exception
+                    failure = ex
+                End Try
+            End Sub))
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>On the UI thread: once a window of type T that was not open before is shown, act on it, as a user would.</summary>
+    Public Sub WhenShown(Of T As Form)(act As Action(Of T))
+        Dim before = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToList()
+        Dim poll As New Timer() With {.Interval = 50}
+        AddHandler poll.Tick,
+            Sub()
+                Dim shown = Application.OpenForms.Cast(Of Form)().OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f) AndAlso f.GetType().Name <> "MessageBoxForm")
+                If shown Is Nothing Then Return
+                poll.Stop()
+                poll.Dispose()
+                act(shown)
+            End Sub
+        poll.Start()
+    End Sub
+
+    ''' <summary>On the UI thread: answers the next file dialog with this file.</summary>
+    Public Sub WhenFileAsked(file As String)
+        WhenShown(Of Form)(Sub(dialog)
+                               dialog.Controls.OfType(Of ComboBox)().Last(Function(c) c.GetType() Is GetType(ComboBox)).Text = file
+                               dialog.AcceptButton.PerformClick()
+                           End Sub)
+    End Sub
+
+    ''' <summary>Lets the UI thread handle its pending messages for a moment.</summary>
+    Public Sub Pump(Optional milliseconds As Integer = 200)
+        Dim until = DateTime.Now.AddMilliseconds(milliseconds)
+        Do While DateTime.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
+        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible).ToList()
+            If box.DialogResult <> DialogResult.None Then Continue For
+            Messages.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+            box.DialogResult = MessageAnswer
+        Next
+    End Sub
+
+    ''' <summary>Closes every window the program has open, so the next test gets new default instances.</summary>
+    Public Sub CloseAll()
+        OnUi(Sub()
+                 For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                     f.Close()
+                 Next
+                 Pump(100)
+             End Sub)
+        Messages.Clear()
+        MessageAnswer = DialogResult.OK
+    End Sub
+End Module
+
+''' <summary>Small steps a user takes, done through the program's own controls.</summary>
+Public Module UserSteps
+    Private ReadOnly Inside As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+
+    ''' <summary>Types into a field and tabs out of it, so its binding takes the text.</summary>
+    Public Sub Enter(box As Control, text As String)
+        box.Focus()
+        box.Text = text
+        box.FindForm().SelectNextControl(box, True, True, True, True)
+    End Sub
+
+    ''' <summary>Raises a control's own event (Click on a picture or label, Leave, Activated ...).</summary>
+    Public Sub Raise(target As Object, eventName As String)
+        target.GetType().GetMethod("On" & eventName, Inside, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Opens FrmDiary as the start does, on the UI thread.</summary>
+    Public Function OpenDiary() As FrmDiary
+        MyProject.Forms.FrmDiary.Show()
+        Pump()
+        Return MyProject.Forms.FrmDiary
+    End Function
+
+    ''' <summary>Adds a diary record through FrmDiary's own table and adapter; the values go by column name.</summary>
+    Public Sub Seed(diary As FrmDiary, ParamArray values() As Object)
+        Dim row = diary.AnglersDiaryDataSet.MainTable.NewMainTableRow()
+        For i = 0 To values.Length - 1 Step 2
+            row(CStr(values(i))) = values(i + 1)
+        Next
+        diary.AnglersDiaryDataSet.MainTable.AddMainTableRow(row)
+        diary.MainTableTableAdapter.Update(diary.AnglersDiaryDataSet.MainTable)
+    End Sub
+
+    Public Function Column(table As DataTable, name As String) As List(Of String)
+        Return table.Rows.Cast(Of DataRow)().Select(Function(r) If(r.IsNull(name), "", r(name).ToString())).ToList()
+    End Function
+End Module

@@ -1,0 +1,60 @@
+Public Class StartTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub StartMakesFrmDiaryTheMainFormAndItsLoadRunsThrough()
+        OnUi(Sub()
+                 Dim app As New MyApplication()
+                 Dim inside = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                 GetType(MyApplication).GetMethod("OnCreateMainForm", inside).Invoke(app, Nothing)
+                 Assert.Same(MyProject.Forms.FrmDiary, GetType(MyApplication).GetProperty("MainForm", inside).GetValue(app))
+                 MyProject.Forms.FrmDiary.Show()
+                 Pump()
+                 Dim diary = MyProject.Forms.FrmDiary
+                 Assert.True(diary.BaitComboBox.Items.Contains("Lugworm"))
+                 Assert.Equal("Define  :", diary.Label6.Text)
+                 Assert.Equal(File.ReadAllLines(Path.Combine(Bin, "googlea.txt"))(0), g_google1)
+                 Assert.Equal(diary.AnglersDiaryDataSet.MainTable.Rows.Count, diary.SecurityDataSet1.MainTable.Rows.Count)
+             End Sub)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub StartPastTheCutOffShowsTheSetUpFilesDialogAndEnds()
+        ' The program as a user starts it, in a folder of its own: the date check shows its
+        ' dialog before any main window, and the program ends when the dialog is closed.
+        Dim folder = Path.Combine(WorkFolder, "start")
+        Directory.CreateDirectory(folder)
+        For Each f In Directory.GetFiles(Bin).Where(Function(n) n.EndsWith(".exe") OrElse n.EndsWith(".dll") OrElse n.EndsWith(".config") OrElse n.EndsWith(".txt"))
+            File.Copy(f, Path.Combine(folder, Path.GetFileName(f)))
+        Next
+        Dim exe = Path.Combine(folder, "SeaAnglingTickList.exe")
+        Using program = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False})
+            Dim caption = ""
+            OnUi(Sub() caption = MyProject.Forms.DialogSetupFilesNotValid.Text)
+            Assert.True(WaitForWindow(caption), "the set-up files dialog did not show")
+            Assert.False(WaitForWindow("Anglers Diary; Home Page", 1), "the diary opened past the cut-off")
+            Process.Start("xdotool", "search --name """ & caption & """ windowfocus --sync key Return").WaitForExit()
+            Assert.True(program.WaitForExit(20000), "the program did not end")
+        End Using
+        Assert.False(File.Exists(Path.Combine(folder, "date.txt")))
+        Assert.False(File.Exists(Path.Combine(folder, "fish.txt")))
+    End Sub
+
+    Private Shared Function WaitForWindow(title As String, Optional seconds As Integer = 30) As Boolean
+        Dim until = DateTime.Now.AddSeconds(seconds)
+        Do While DateTime.Now < until
+            Using search = Process.Start(New ProcessStartInfo("xdotool", "search --name """ & title & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim found = search.StandardOutput.ReadToEnd()
+                search.WaitForExit()
+                If found.Trim() <> "" Then Return True
+            End Using
+            Threading.Thread.Sleep(250)
+        Loop
+        Return False
+    End Function
+End Class
