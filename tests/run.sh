@@ -16,9 +16,9 @@ runner=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools
 results=$(mktemp)
 status=0
 MONO_IOMAP=all mono "$runner" tests/SeaAnglingTickList.Tests/bin/Debug/net48/SeaAnglingTickList.Tests.dll -noshadow -xml "$results" || status=$?
-total=$(grep -o ' total="[0-9]*"' "$results" | grep -o '[0-9]*' || echo 0)
-failed=$(grep -o ' failed="[0-9]*"' "$results" | grep -o '[0-9]*' || echo 0)
-passed=$(grep -o ' passed="[0-9]*"' "$results" | grep -o '[0-9]*' || echo 0)
-echo "${passed:-0} passed, ${failed:-0} failed"
+summary=$(grep -o '<assembly [^>]*' "$results" || true)
+count() { echo "$summary" | grep -o " $1=\"[0-9]*\"" | grep -o '[0-9]*' || echo 0; }
+total=$(count total)
+echo "$(count passed) passed, $(count failed) failed"
 [ "${total:-0}" -gt 0 ] || status=1
 exit $status

@@ -9,33 +9,33 @@
 Public Module Harness
     Public ReadOnly Messages As New List(Of String)
     Public MessageAnswer As DialogResult = DialogResult.OK
-    Public WorkFolder As String
-    Public ProgramFolder As String
-    Public ReadOnly Bin As String = AppDomain.CurrentDomain.BaseDirectory
+    Private work As String
+    Private ProgramFolder As String
+    Private ReadOnly programBin As String = AppDomain.CurrentDomain.BaseDirectory
     Private uiControl As Control
     Private standIn As Process
 
     Private Sub Start()
         If uiControl IsNot Nothing Then Return
-        WorkFolder = Path.Combine(Path.GetTempPath(), "anglers-" & Guid.NewGuid().ToString("N"))
-        ProgramFolder = Path.Combine(WorkFolder, "C:", "Program Files", "Example Vendor", "Anglers Diary")
+        work = Path.Combine(Path.GetTempPath(), "anglers-" & Guid.NewGuid().ToString("N"))
+        ProgramFolder = Path.Combine(work, "C:", "Program Files", "Example Vendor", "Anglers Diary")
         Directory.CreateDirectory(ProgramFolder)
-        Environment.CurrentDirectory = WorkFolder
+        Environment.CurrentDirectory = work
         For Each name In {"backup.txt", "install.txt", "define1.txt", "define2.txt"}
-            File.Delete(Path.Combine(Bin, name))
+            File.Delete(Path.Combine(programBin, name))
         Next
-        File.Copy(Path.Combine(Bin, "baitList.txt"), Path.Combine(ProgramFolder, "BaitList.txt"))
+        File.Copy(Path.Combine(programBin, "baitList.txt"), Path.Combine(ProgramFolder, "BaitList.txt"))
 
         Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         listener.Start()
         Dim port = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
         listener.Stop()
-        Dim root = Bin
+        Dim root = programBin
         Do Until Directory.Exists(Path.Combine(root, "stubs"))
             root = Path.GetDirectoryName(root.TrimEnd("/"c))
         Loop
         Dim dll = Path.Combine(root, "stubs/SqlServerStandIn/bin/Release/net10.0/SqlServerStandIn.dll")
-        Dim scripts = String.Join(" ", {"AnglersDiary", "Species", "Location"}.Select(Function(n) """" & Path.Combine(Bin, n & ".sql") & """"))
+        Dim scripts = String.Join(" ", {"AnglersDiary", "Species", "Location"}.Select(Function(n) """" & Path.Combine(programBin, n & ".sql") & """"))
         standIn = Process.Start(New ProcessStartInfo("dotnet", $"""{dll}"" {port} ""{ProgramFolder}"" {scripts}") With {
             .UseShellExecute = False, .RedirectStandardOutput = True})
         Do
@@ -43,7 +43,7 @@ Public Module Harness
             If line Is Nothing Then Throw New Exception("the SQL Server stand-in did not start")
             If line.Contains("listening") Then Exit Do
         Loop
-        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() standIn.Kill()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf Finish
         For Each db In {"AnglersDiary", "Species", "Location"}
             MySettings.Default(db & "ConnectionString") = $"Data Source=127.0.0.1,{port};Initial Catalog={db};User ID=angler;Password=angler"
         Next
@@ -51,6 +51,7 @@ Public Module Harness
         Dim started As New Threading.ManualResetEvent(False)
         Dim ui As New Threading.Thread(
             Sub()
+                Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
                 uiControl = New Control()
                 uiControl.CreateControl()
                 Dim answerer As New Timer() With {.Interval = 50}
@@ -65,11 +66,39 @@ Public Module Harness
         started.WaitOne()
     End Sub
 
+    ''' <summary>Ends the windows and their thread before the test domain unloads, then the stand-in.</summary>
+    Private Sub Finish(sender As Object, e As EventArgs)
+        uiControl.Invoke(New MethodInvoker(
+            Sub()
+                For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                    f.Dispose()
+                Next
+                Application.ExitThread()
+            End Sub))
+        standIn.Kill()
+    End Sub
+
+    ''' <summary>The program folder of the tests' run (the domain's base): baitList.txt, define1.txt, backup.txt ...</summary>
+    Public ReadOnly Property Bin As String
+        Get
+            Start()
+            Return programBin
+        End Get
+    End Property
+
+    ''' <summary>The working folder, laid out as the Windows disk: C:/Program Files/... and drive folders.</summary>
+    Public ReadOnly Property WorkFolder As String
+        Get
+            Start()
+            Return work
+        End Get
+    End Property
+
     ''' <summary>Runs the action on the UI thread and waits for it; its exception is thrown here.</summary>
     Public Sub OnUi(action As Action)
         Start()
         Dim failure As Exception = Nothing
-        uiControl.Invoke(New MethodInvoker(
+        Dim done = uiControl.BeginInvoke(New MethodInvoker(
             Sub()
                 Try
                     action()
@@ -77,6 +106,12 @@ Public Module Harness
                     failure = ex
                 End Try
             End Sub))
+        If Not done.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(60)) Then
+            ' A window left waiting for an answer: close them all so the next test can run.
+            uiControl.BeginInvoke(New MethodInvoker(Sub() Application.OpenForms.Cast(Of Form)().ToList().ForEach(Sub(f) f.Dispose())))
+            done.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(10))
+            Throw New TimeoutException("a window was left waiting")
+        End If
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
@@ -124,7 +159,13 @@ Public Module Harness
     Public Sub CloseAll()
         OnUi(Sub()
                  For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                     f.Close()
+                     Try
+                         f.Close()
+                     Catch ex As Exception
+                         ' A save that fails on close is the closing test's business, not teardown's.
+                     Finally
+                         f.Dispose()
+                     End Try
                  Next
                  Pump(100)
              End Sub)
@@ -151,9 +192,40 @@ Public Module UserSteps
 
     ''' <summary>Opens FrmDiary as the start does, on the UI thread.</summary>
     Public Function OpenDiary() As FrmDiary
-        MyProject.Forms.FrmDiary.Show()
+        Dim diary = MyProject.Forms.FrmDiary
+        NoNulls(diary.AnglersDiaryDataSet.MainTable, "Weight lb", "Weight oz", "Image 1", "Image 2")
+        diary.Show()
         Pump()
-        Return MyProject.Forms.FrmDiary
+        Return diary
+    End Function
+
+    ''' <summary>
+    ''' Mono's Binding throws on DBNull for a NumericUpDown's Value or a PictureBox's Image, where
+    ''' .NET shows nothing (README, "Under Mono"), so the tests' new rows start with a value there.
+    ''' </summary>
+    Public Sub NoNulls(table As DataTable, ParamArray columns() As String)
+        For Each name In columns
+            If table.Columns(name).DataType Is GetType(Byte()) Then
+                Using blank As New Bitmap(2, 2), stream As New MemoryStream()
+                    blank.Save(stream, Imaging.ImageFormat.Png)
+                    table.Columns(name).DefaultValue = stream.ToArray()
+                End Using
+            Else
+                table.Columns(name).DefaultValue = 0
+            End If
+        Next
+    End Sub
+
+    ''' <summary>FrmSpecies' default instance, its new rows starting with images (see NoNulls).</summary>
+    Public Function Species() As FrmSpecies
+        NoNulls(MyProject.Forms.FrmSpecies.SpeciesDataSet.Speciestable, "Image", "Image2")
+        Return MyProject.Forms.FrmSpecies
+    End Function
+
+    ''' <summary>FrmLocation's default instance, its new rows starting with an image (see NoNulls).</summary>
+    Public Function Location() As FrmLocation
+        NoNulls(MyProject.Forms.FrmLocation.LocationDataSet.location, "Image")
+        Return MyProject.Forms.FrmLocation
     End Function
 
     ''' <summary>Adds a diary record through FrmDiary's own table and adapter; the values go by column name.</summary>
@@ -164,6 +236,7 @@ Public Module UserSteps
         Next
         diary.AnglersDiaryDataSet.MainTable.AddMainTableRow(row)
         diary.MainTableTableAdapter.Update(diary.AnglersDiaryDataSet.MainTable)
+        diary.MainTableBindingSource.ResetBindings(False)
     End Sub
 
     Public Function Column(table As DataTable, name As String) As List(Of String)

@@ -27,6 +27,7 @@ Public Class StartTests
     Public Sub StartPastTheCutOffShowsTheSetUpFilesDialogAndEnds()
         ' The program as a user starts it, in a folder of its own: the date check shows its
         ' dialog before any main window, and the program ends when the dialog is closed.
+        CloseAll()
         Dim folder = Path.Combine(WorkFolder, "start")
         Directory.CreateDirectory(folder)
         For Each f In Directory.GetFiles(Bin).Where(Function(n) n.EndsWith(".exe") OrElse n.EndsWith(".dll") OrElse n.EndsWith(".config") OrElse n.EndsWith(".txt"))
@@ -35,11 +36,18 @@ Public Class StartTests
         Dim exe = Path.Combine(folder, "SeaAnglingTickList.exe")
         Using program = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False})
             Dim caption = ""
-            OnUi(Sub() caption = MyProject.Forms.DialogSetupFilesNotValid.Text)
+            OnUi(Sub()
+                     Using dialog As New DialogSetupFilesNotValid()
+                         caption = dialog.Text
+                     End Using
+                 End Sub)
             Assert.True(WaitForWindow(caption), "the set-up files dialog did not show")
             Assert.False(WaitForWindow("Anglers Diary; Home Page", 1), "the diary opened past the cut-off")
-            Process.Start("xdotool", "search --name """ & caption & """ windowfocus --sync key Return").WaitForExit()
-            Assert.True(program.WaitForExit(20000), "the program did not end")
+            For attempt = 1 To 5
+                Process.Start("xdotool", "search --onlyvisible --name """ & caption & """ windowfocus --sync key Return").WaitForExit()
+                If program.WaitForExit(4000) Then Exit For
+            Next
+            Assert.True(program.HasExited, "the program did not end")
         End Using
         Assert.False(File.Exists(Path.Combine(folder, "date.txt")))
         Assert.False(File.Exists(Path.Combine(folder, "fish.txt")))
