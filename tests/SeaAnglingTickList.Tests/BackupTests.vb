@@ -15,9 +15,14 @@ Public Class BackupTests
         AddHandler poll.Tick,
             Sub()
                 Dim dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                If dialog Is Nothing Then answered = Nothing
                 If dialog Is Nothing OrElse dialog Is answered Then Return
                 answered = dialog
+                Dim hidden As EventHandler = Nothing
+                hidden = Sub()
+                             answered = Nothing
+                             RemoveHandler dialog.VisibleChanged, hidden
+                         End Sub
+                AddHandler dialog.VisibleChanged, hidden
                 Dim letter = answers.Dequeue()
                 If answers.Count = 0 Then poll.Dispose()
                 If letter = "EXIT" Then
