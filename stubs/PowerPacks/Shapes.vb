@@ -1,8 +1,6 @@
 ' Stand-in for the Visual Basic Power Packs shapes (Microsoft.VisualBasic.PowerPacks.Vs):
 ' only what FrmDiary uses - rectangles whose borders are drawn, in their own colours, by a
 ' ShapeContainer control that the form places behind its other controls.
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace Microsoft.VisualBasic.PowerPacks
 

@@ -2,11 +2,6 @@
 ' .rdlc layouts. This one reads no layout: RefreshReport shows, plainly, the rows that each data
 ' source holds at that moment, in one read-only grid per source under the source's name.
 ' Byte() columns (stored pictures) are shown as pictures.
-Imports System.ComponentModel
-Imports System.Data
-Imports System.Drawing
-Imports System.IO
-Imports System.Windows.Forms
 
 Namespace Microsoft.Reporting.WinForms
 

@@ -6,14 +6,6 @@
 '
 ' Usage: dotnet SqlServerStandIn.dll <port> <datafolder> [<NAME.sql> ...]
 Option Strict On
-Imports System.Globalization
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Text
-Imports System.Text.RegularExpressions
-Imports System.Threading
-Imports Microsoft.Data.Sqlite
 
 Module Program
 
