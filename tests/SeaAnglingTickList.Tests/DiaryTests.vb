@@ -39,6 +39,21 @@ Public Class DiaryTests
     End Sub
 
     <Fact>
+    Public Sub SavingARecordChangedMeanwhileReportsTheConcurrencyError()
+        OnUi(Sub()
+                 Dim d = OpenDiary()
+                 Seed(d, "Date", New Date(2006, 6, 6), "Species", "Twice Edited Bass")
+                 d.ListViewToolStripMenuItem.PerformClick()
+                 Dim list = MyProject.Forms.FrmListView
+                 list.ListViewDataSet.MainTable.Rows(Column(list.ListViewDataSet.MainTable, "Species").IndexOf("Twice Edited Bass"))("Date") = New Date(2006, 6, 7)
+                 list.MainTableBindingNavigatorSaveItem.PerformClick()
+                 d.MainTableBindingSource.Position = Column(d.AnglersDiaryDataSet.MainTable, "Species").IndexOf("Twice Edited Bass")
+                 Enter(d.NotesTextBox, "edited in the diary too")
+                 Assert.Throws(Of DBConcurrencyException)(Sub() d.MainTableBindingNavigatorSaveItem.PerformClick())
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SpeciesChosenInTheSpeciesDatabaseIsCopiedIntoTheRecord()
         OnUi(Sub()
                  Dim d = OpenDiary()
