@@ -12,7 +12,6 @@ mkdir -p "$prog"
 out="$here/src/bin/Release/net48"
 cp "$out"/*.exe "$out"/*.dll "$out"/*.config "$out"/*.sql "$prog/"
 cp -n "$out"/*.txt "$prog/"
-[ -e "$prog/BaitList.txt" ] || cp "$prog/baitList.txt" "$prog/BaitList.txt"
 dotnet "$here/stubs/SqlServerStandIn/bin/Release/net10.0/SqlServerStandIn.dll" 14330 "$prog" \
   "$prog/AnglersDiary.sql" "$prog/Species.sql" "$prog/Location.sql" > "$disk/standin.log" 2>&1 &
 standin=$!

@@ -66,8 +66,9 @@ Public Module Harness
         started.WaitOne()
     End Sub
 
-    ''' <summary>Ends the windows and their thread before the test domain unloads, then the stand-in.</summary>
+    ''' <summary>Ends the stand-in, then the windows and their thread, before the test domain unloads.</summary>
     Private Sub Finish(sender As Object, e As EventArgs)
+        standIn.Kill()
         uiControl.Invoke(New MethodInvoker(
             Sub()
                 For Each f In Application.OpenForms.Cast(Of Form)().ToList()
@@ -75,7 +76,6 @@ Public Module Harness
                 Next
                 Application.ExitThread()
             End Sub))
-        standIn.Kill()
     End Sub
 
     ''' <summary>The program folder of the tests' run (the domain's base): baitList.txt, define1.txt, backup.txt ...</summary>

@@ -53,6 +53,27 @@ Public Class StartTests
         Assert.False(File.Exists(Path.Combine(folder, "fish.txt")))
     End Sub
 
+    <Fact>
+    Public Sub LicenceDialogsOnlyCollectWhatIsTyped()
+        OnUi(Sub()
+                 WhenShown(Of DialogRegProg)(Sub(f) f.Close())
+                 MyProject.Forms.DialogRegProg.ShowDialog()
+                 Assert.Equal("Close", g_vernum)
+                 WhenShown(Of DialogRegProg)(Sub(f)
+                                                 f.TextBox1.Text = "not a key"
+                                                 f.OK_Button.PerformClick()
+                                             End Sub)
+                 MyProject.Forms.DialogRegProg.ShowDialog()
+                 Assert.Equal("not a key", g_vernum)
+                 WhenShown(Of DialogSecurity)(Sub(f)
+                                                  f.TextBox1.Text = "not a code"
+                                                  f.Cancel_Button.PerformClick()
+                                              End Sub)
+                 MyProject.Forms.DialogSecurity.ShowDialog()
+                 Assert.Equal("", g_security1)
+             End Sub)
+    End Sub
+
     Private Shared Function WaitForWindow(title As String, Optional seconds As Integer = 30) As Boolean
         Dim until = DateTime.Now.AddSeconds(seconds)
         Do While DateTime.Now < until
