@@ -98,6 +98,13 @@ Namespace Microsoft.Reporting.WinForms
                 shown.HeaderText = column.ColumnName
                 grid.Columns.Add(shown)
             Next
+            ' A record without a picture shows an empty cell.
+            AddHandler grid.CellFormatting, Sub(sender, e)
+                                                If TypeOf e.Value Is DBNull AndAlso grid.Columns(e.ColumnIndex).GetType() Is GetType(DataGridViewImageColumn) Then
+                                                    e.Value = Nothing
+                                                    e.FormattingApplied = True
+                                                End If
+                                            End Sub
             grid.DataSource = table
             Return grid
         End Function

@@ -13,6 +13,7 @@ Public Module Harness
     Private ProgramFolder As String
     Private ReadOnly programBin As String = AppDomain.CurrentDomain.BaseDirectory
     Private uiControl As Control
+    Private ReadOnly polls As New List(Of Timer)
     Private standIn As Process
 
     Private Sub Start()
@@ -119,6 +120,7 @@ Public Module Harness
     Public Sub WhenShown(Of T As Form)(act As Action(Of T))
         Dim before = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToList()
         Dim poll As New Timer() With {.Interval = 50}
+        polls.Add(poll)
         AddHandler poll.Tick,
             Sub()
                 Dim shown = Application.OpenForms.Cast(Of Form)().OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f) AndAlso f.GetType().Name <> "MessageBoxForm")
@@ -158,6 +160,8 @@ Public Module Harness
     ''' <summary>Closes every window the program has open, so the next test gets new default instances.</summary>
     Public Sub CloseAll()
         OnUi(Sub()
+                 polls.ForEach(Sub(p) p.Dispose())
+                 polls.Clear()
                  For Each f In Application.OpenForms.Cast(Of Form)().ToList()
                      Try
                          f.Close()
