@@ -117,10 +117,7 @@ Public Class DiaryTests
 
     <Fact>
     Public Sub RecordImageComesFromAFileOrTheClipboardAndIsDeleted()
-        Dim picture = Path.Combine(WorkFolder, "catch.png")
-        Using image As New Bitmap(6, 6)
-            image.Save(picture, Imaging.ImageFormat.Png)
-        End Using
+        Dim picture = PictureFile("catch.png", 6)
         OnUi(Sub()
                  Dim d = OpenDiary()
                  d.BindingNavigatorAddNewItem.PerformClick()

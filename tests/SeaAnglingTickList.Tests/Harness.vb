@@ -243,6 +243,15 @@ Public Module UserSteps
         diary.MainTableBindingSource.ResetBindings(False)
     End Sub
 
+    ''' <summary>A small blank PNG picture in the working folder, for the file dialogs.</summary>
+    Public Function PictureFile(name As String, size As Integer) As String
+        Dim file = Path.Combine(WorkFolder, name)
+        Using picture As New Bitmap(size, size)
+            picture.Save(file, Imaging.ImageFormat.Png)
+        End Using
+        Return file
+    End Function
+
     Public Function Column(table As DataTable, name As String) As List(Of String)
         Return table.Rows.Cast(Of DataRow)().Select(Function(r) If(r.IsNull(name), "", r(name).ToString())).ToList()
     End Function

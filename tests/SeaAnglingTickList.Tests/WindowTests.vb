@@ -54,10 +54,7 @@ Public Class WindowTests
 
     <Fact>
     Public Sub SpeciesDatabaseKeepsSearchesAndDeletesSpeciesWithTheirImages()
-        Dim picture = Path.Combine(WorkFolder, "species.png")
-        Using image As New Bitmap(5, 5)
-            image.Save(picture, Imaging.ImageFormat.Png)
-        End Using
+        Dim picture = PictureFile("species.png", 5)
         OnUi(Sub()
                  Dim s As FrmSpecies = Nothing
                  For Each name In {"Thornback Ray", "Spotted Ray"}
@@ -111,10 +108,7 @@ Public Class WindowTests
 
     <Fact>
     Public Sub LocationDatabaseKeepsSearchesAndDeletesLocations()
-        Dim picture = Path.Combine(WorkFolder, "location.png")
-        Using image As New Bitmap(4, 4)
-            image.Save(picture, Imaging.ImageFormat.Png)
-        End Using
+        Dim picture = PictureFile("location.png", 4)
         OnUi(Sub()
                  Dim l As FrmLocation = Nothing
                  For Each name In {"Kimmeridge Ledges", "Kimmeridge Bay", "Worbarrow"}
