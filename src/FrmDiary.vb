@@ -2,6 +2,16 @@ Imports System.IO
 Partial Public Class FrmDiary
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        InitializeComponent()
+        MonoBindings(Me)
+    End Sub
+
+    ''' <summary>Mono's own Validate takes nothing from the controls (MdlMonoBinding).</summary>
+    Public Shadows Function Validate() As Boolean
+        Return MonoValidate(Me)
+    End Function
+
     Private Sub MainTableBindingNavigatorSaveItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainTableBindingNavigatorSaveItem.Click
         ' A record without a date is never saved from here. FrmDiary_FormClosing saves without
         ' this check.

@@ -1,5 +1,15 @@
 Public Class FrmListView
 
+    Public Sub New()
+        InitializeComponent()
+        MonoBindings(Me)
+    End Sub
+
+    ''' <summary>Mono's own Validate takes nothing from the controls (MdlMonoBinding).</summary>
+    Public Shadows Function Validate() As Boolean
+        Return MonoValidate(Me)
+    End Function
+
     Private Sub MainTableBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainTableBindingNavigatorSaveItem.Click
         ' Validate and EndEdit must run before Update, in this order, or the cell being edited and
         ' the current row's pending edit are not in the table and are not saved.

@@ -1,5 +1,15 @@
 Public Class FrmLocation
 
+    Public Sub New()
+        InitializeComponent()
+        MonoBindings(Me)
+    End Sub
+
+    ''' <summary>Mono's own Validate takes nothing from the controls (MdlMonoBinding).</summary>
+    Public Shadows Function Validate() As Boolean
+        Return MonoValidate(Me)
+    End Function
+
     Private Sub LocationBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LocationBindingNavigatorSaveItem.Click
         ' Validate and EndEdit push the field still being edited into the row; without them Update
         ' misses it.

@@ -3,6 +3,16 @@ Imports Sea_Angling_Tick_List.MdlDeclareGlobalVariables
 Public Class FrmSpecies
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        InitializeComponent()
+        MonoBindings(Me)
+    End Sub
+
+    ''' <summary>Mono's own Validate takes nothing from the controls (MdlMonoBinding).</summary>
+    Public Shadows Function Validate() As Boolean
+        Return MonoValidate(Me)
+    End Function
+
     Private Sub SpeciestableBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeciestableBindingNavigatorSaveItem.Click
         ' Validate commits the focused control's text, EndEdit pushes the current row into the
         ' table, and only then can Update see it. Any other order can leave the last edit unsaved.

@@ -10,30 +10,38 @@ Public Class DiaryTests
         OnUi(Sub()
                  Dim d = OpenDiary()
                  d.BindingNavigatorAddNewItem.PerformClick()
-                 d.BindingNavigatorMoveLastItem.PerformClick()
                  Enter(d.SpeciesTextBox, "Tope")
                  d.MainTableBindingNavigatorSaveItem.PerformClick()
                  Enter(d.DateTextBox, "2010-06-01")
-                 Enter(d.NotesTextBox, "off the pier")
+                 Enter(d.LocationTextBox, "Hayling Island")
+                 ' Save is clicked while the notes are still being typed.
+                 d.NotesTextBox.Focus()
+                 d.NotesTextBox.Text = "off the pier"
                  d.MainTableBindingNavigatorSaveItem.PerformClick()
                  d.BindingNavigatorAddNewItem.PerformClick()
-                 d.BindingNavigatorMoveLastItem.PerformClick()
+                 Assert.Equal({"", "", ""}, {d.DateTextBox.Text, d.SpeciesTextBox.Text, d.NotesTextBox.Text})
                  Enter(d.DateTextBox, "2010-06-02")
                  Enter(d.SpeciesTextBox, "Smoothhound")
                  d.BindingNavigatorMovePreviousItem.PerformClick()
-                 Assert.Equal("Tope", d.SpeciesTextBox.Text)
+                 Assert.Equal({"Tope", "off the pier"}, {d.SpeciesTextBox.Text, d.NotesTextBox.Text})
                  d.Close()
              End Sub)
         Assert.Equal({"You must enter a date for your record before you save it"}, Messages)
         OnUi(Sub()
-                 Dim d = OpenDiary()
-                 Dim species = Column(d.AnglersDiaryDataSet.MainTable, "Species")
-                 Assert.Contains("Smoothhound", species)
-                 Assert.Equal("off the pier", d.AnglersDiaryDataSet.MainTable.Rows(species.IndexOf("Tope"))("Notes"))
-                 d.MainTableBindingSource.Position = species.IndexOf("Smoothhound")
-                 d.BindingNavigatorDeleteItem.PerformClick()
-                 d.MainTableBindingNavigatorSaveItem.PerformClick()
-                 d.Close()
+                 ' Saved without weights or pictures, each record shows all its fields; opening and
+                 ' closing the window changes none of them.
+                 For Each closing In {True, False}
+                     Dim d = OpenDiary()
+                     d.MainTableBindingSource.Position = Column(d.AnglersDiaryDataSet.MainTable, "Species").IndexOf("Tope")
+                     Assert.Equal({"Hayling Island", "Tope", "off the pier"}, {d.LocationTextBox.Text, d.SpeciesTextBox.Text, d.NotesTextBox.Text})
+                     Assert.True(d.AnglersDiaryDataSet.MainTable.Rows(d.MainTableBindingSource.Position).IsNull("Bait"))
+                     d.BindingNavigatorMoveNextItem.PerformClick()
+                     Assert.Equal("Smoothhound", d.SpeciesTextBox.Text)
+                     If closing Then d.Close()
+                 Next
+                 MyProject.Forms.FrmDiary.BindingNavigatorDeleteItem.PerformClick()
+                 MyProject.Forms.FrmDiary.MainTableBindingNavigatorSaveItem.PerformClick()
+                 MyProject.Forms.FrmDiary.Close()
              End Sub)
         OnUi(Sub() Assert.DoesNotContain("Smoothhound", Column(OpenDiary().AnglersDiaryDataSet.MainTable, "Species")))
     End Sub
@@ -55,28 +63,33 @@ Public Class DiaryTests
 
     <Fact>
     Public Sub SpeciesChosenInTheSpeciesDatabaseIsCopiedIntoTheRecord()
+        Dim picture = PictureFile("bream.png", 4)
         OnUi(Sub()
                  Dim d = OpenDiary()
                  d.BindingNavigatorAddNewItem.PerformClick()
-                 d.BindingNavigatorMoveLastItem.PerformClick()
                  Enter(d.DateTextBox, "2009-09-09")
-                 Dim s = Species()
                  d.Button1.PerformClick()
+                 Dim s = MyProject.Forms.FrmSpecies
                  Assert.True(s.Visible)
                  s.BindingNavigatorAddNewItem.PerformClick()
-                 s.BindingNavigatorMoveLastItem.PerformClick()
                  Enter(s.Species_NameTextBox, "Black Bream")
                  Enter(s.HabitatTextBox, "Reefs and wrecks")
                  Enter(s.BaitTextBox, "Squid strip")
-                 s.Image2PictureBox.Image = New Bitmap(4, 4)
+                 WhenFileAsked(picture)
+                 s.Button7.PerformClick()
                  s.Button1.PerformClick()
                  Pump()
                  Raise(d, "Activated")
                  Assert.Equal("Black Bream", d.SpeciesTextBox.Text)
                  Assert.Equal("Reefs and wrecks", d.HabitatTextBox.Text)
                  Assert.Equal("Squid strip", d.Preferred_FoodTextBox.Text)
-                 Assert.NotNull(d.Image_2PictureBox.Image)
+                 Assert.Equal(4, d.Image_2PictureBox.Image.Width)
                  Assert.Equal("", g_species)
+                 d.MainTableBindingNavigatorSaveItem.PerformClick()
+                 d.Dispose()
+                 d = DiaryAt("Black Bream")
+                 Assert.Equal({"Reefs and wrecks", "Squid strip"}, {d.HabitatTextBox.Text, d.Preferred_FoodTextBox.Text})
+                 Assert.Equal(4, d.Image_2PictureBox.Image.Width)
              End Sub)
     End Sub
 
@@ -86,24 +99,36 @@ Public Class DiaryTests
         OnUi(Sub()
                  Dim d = OpenDiary()
                  d.BindingNavigatorAddNewItem.PerformClick()
-                 d.BindingNavigatorMoveLastItem.PerformClick()
                  Enter(d.DateTextBox, "2009-09-10")
-                 Dim l = Location()
+                 Enter(d.SpeciesTextBox, "Tub Gurnard")
                  d.Button2.PerformClick()
-                 For Each area In {"Chesil Beach", "Portland Bill"}
+                 Dim l = MyProject.Forms.FrmLocation
+                 ' The location deleted last leaves a gap, so the next new number comes from the database.
+                 For Each area In {"Chesil Beach", "Lost Cove"}
                      l.BindingNavigatorAddNewItem.PerformClick()
-                     l.BindingNavigatorMoveLastItem.PerformClick()
                      Enter(l.Name_of_areaTextBox, area)
                      Enter(l.CountyTextBox, "Dorset")
                      l.LocationBindingNavigatorSaveItem.PerformClick()
                  Next
+                 l.BindingNavigatorDeleteItem.PerformClick()
+                 l.LocationBindingNavigatorSaveItem.PerformClick()
+                 l.Close()
+                 d.Button2.PerformClick()
+                 l = MyProject.Forms.FrmLocation
+                 l.BindingNavigatorAddNewItem.PerformClick()
+                 Enter(l.Name_of_areaTextBox, "Portland Bill")
+                 Enter(l.CountyTextBox, "Dorset")
+                 l.LocationBindingNavigatorSaveItem.PerformClick()
+                 ' The new record's number shows as soon as it is saved, and is handed on.
                  number = l.Record_NoTextBox.Text
                  l.Button1.PerformClick()
                  Pump()
                  Raise(d, "Activated")
                  Assert.StartsWith("Portland Bill , Dorset", d.LocationTextBox.Text)
                  Assert.Equal(number, d.LocationRecNoTextBox.Text)
-                 d.Label1.Text = d.Label1.Text
+                 d.Close()
+                 d = DiaryAt("Tub Gurnard")
+                 Assert.StartsWith("Portland Bill , Dorset", d.LocationTextBox.Text)
                  Raise(d.Label1, "Click")
                  Pump()
                  Assert.Equal(number, MyProject.Forms.FrmLocation.Record_NoTextBox.Text)
@@ -121,24 +146,39 @@ Public Class DiaryTests
         OnUi(Sub()
                  Dim d = OpenDiary()
                  d.BindingNavigatorAddNewItem.PerformClick()
-                 d.BindingNavigatorMoveLastItem.PerformClick()
                  Enter(d.DateTextBox, "2011-01-01")
+                 Enter(d.SpeciesTextBox, "Pictured Plaice")
                  WhenFileAsked(picture)
                  d.Button3.PerformClick()
                  Assert.Equal(6, d.Image_1PictureBox.Image.Width)
+                 d.MainTableBindingNavigatorSaveItem.PerformClick()
+                 d.BindingNavigatorAddNewItem.PerformClick()
+                 Assert.Null(d.Image_1PictureBox.Image)
+                 Enter(d.DateTextBox, "2011-01-02")
+                 Enter(d.SpeciesTextBox, "Plain Plaice")
+                 d.Close()
+                 d = DiaryAt("Pictured Plaice")
+                 Assert.Equal(6, d.Image_1PictureBox.Image.Width)
+                 d.BindingNavigatorMoveNextItem.PerformClick()
+                 Assert.Equal("Plain Plaice", d.SpeciesTextBox.Text)
+                 Assert.Null(d.Image_1PictureBox.Image)
+                 d.BindingNavigatorMovePreviousItem.PerformClick()
                  MessageAnswer = DialogResult.Cancel
                  Clipboard.SetText("a note, not a picture")
                  d.Button4.PerformClick()
                  d.Button5.PerformClick()
                  Assert.Equal(6, d.Image_1PictureBox.Image.Width)
                  MessageAnswer = DialogResult.OK
-                 d.Button5.PerformClick()
-                 Assert.Null(d.Image_1PictureBox.Image)
                  d.Button4.PerformClick()
+                 Assert.Null(d.Image_1PictureBox.Image)
+                 d.Button5.PerformClick()
+                 d.Button4.PerformClick()
+                 d.Dispose()
+                 Assert.Null(DiaryAt("Pictured Plaice").Image_1PictureBox.Image)
              End Sub)
         Assert.Equal({"If you click OK you will remove the image from the record, if you do not want to do this click CANCEL.",
                       "Are you sure you want to overwrite the current image?",
-                      "Are you sure you want to overwrite the current image?",
+                      "If you click OK you will remove the image from the record, if you do not want to do this click CANCEL.",
                       "If you click OK you will remove the image from the record, if you do not want to do this click CANCEL.",
                       "You are trying to delete 'nothing'"}, Messages)
     End Sub
@@ -148,7 +188,6 @@ Public Class DiaryTests
         OnUi(Sub()
                  Dim d = OpenDiary()
                  d.BindingNavigatorAddNewItem.PerformClick()
-                 d.BindingNavigatorMoveLastItem.PerformClick()
                  d.LocationTextBox.Text = "Dungeness"
                  d.BaitComboBox.Text = "Lugworm"
                  d.Height_TideComboBox.Text = "5"
@@ -161,15 +200,18 @@ Public Class DiaryTests
                  Assert.Equal(Color.PeachPuff, d.DateTextBox.BackColor)
                  Assert.True(d.Button12.Visible)
                  d.BindingNavigatorAddNewItem.PerformClick()
-                 d.BindingNavigatorMoveLastItem.PerformClick()
+                 Enter(d.SpeciesTextBox, "Carried Dab")
                  For Each button In {d.Button7, d.Button6, d.Button8, d.Button9, d.Button12}
                      button.PerformClick()
                  Next
-                 Assert.Equal({"Dungeness", "Lugworm", "5", "Flood", "Force 3", "2012-03-04"},
-                              {d.LocationTextBox.Text, d.BaitComboBox.Text, d.Height_TideComboBox.Text, d.StatetidetextComboBox.Text, d.Wind_speedComboBox.Text, d.DateTextBox.Text})
+                 Dim carried = Function(f As FrmDiary) {f.LocationTextBox.Text, f.BaitComboBox.Text, f.Height_TideComboBox.Text, f.StatetidetextComboBox.Text, f.Wind_speedComboBox.Text, CDate(f.DateTextBox.Text).ToString("yyyy-MM-dd")}
+                 Assert.Equal({"Dungeness", "Lugworm", "5", "Flood", "Force 3", "2012-03-04"}, carried(d))
+                 d.MainTableBindingNavigatorSaveItem.PerformClick()
                  d.CheckBox5.Checked = False
                  Assert.False(d.Button12.Visible)
                  Assert.Equal(Color.White, d.DateTextBox.BackColor)
+                 d.Dispose()
+                 Assert.Equal({"Dungeness", "Lugworm", "5.0", "Flood", "Force 3", "2012-03-04"}, carried(DiaryAt("Carried Dab")))
              End Sub)
     End Sub
 
@@ -178,7 +220,7 @@ Public Class DiaryTests
         OnUi(Sub()
                  Dim d = OpenDiary()
                  d.BindingNavigatorAddNewItem.PerformClick()
-                 d.BindingNavigatorMoveLastItem.PerformClick()
+                 Enter(d.SpeciesTextBox, "Weighed Wrasse")
                  Raise(d.Weight_lb_ozTextBox, "Enter")
                  Assert.True(d.Weight_lbNumericUpDown.Visible, "spinners shown")
                  d.Weight_lbNumericUpDown.Value = 5
@@ -190,6 +232,10 @@ Public Class DiaryTests
                  Assert.Equal(Color.Gold, d.Label4.BackColor)
                  d.DateTimePicker1.Value = New Date(2013, 7, 8)
                  Assert.Equal(d.DateTimePicker1.Text, d.DateTextBox.Text)
+                 d.Close()
+                 d = DiaryAt("Weighed Wrasse")
+                 Assert.Equal({"5 lb 3 oz", "5", "3", "2013-07-08"}, {d.Weight_lb_ozTextBox.Text, d.Weight_lbNumericUpDown.Text, d.Weight_ozNumericUpDown.Text, CDate(d.DateTextBox.Text).ToString("yyyy-MM-dd")})
+                 Assert.Equal(Color.Gold, d.Label4.BackColor)
              End Sub)
     End Sub
 
@@ -296,7 +342,6 @@ Public Class DiaryTests
         OnUi(Sub()
                  Dim d = OpenDiary()
                  d.BindingNavigatorAddNewItem.PerformClick()
-                 d.BindingNavigatorMoveLastItem.PerformClick()
                  Enter(d.DateTextBox, "2009-09-11")
                  d.Button11.PerformClick()
                  d.SpeciesTextBox.Text = "Conger Eel"

@@ -197,39 +197,16 @@ Public Module UserSteps
     ''' <summary>Opens FrmDiary as the start does, on the UI thread.</summary>
     Public Function OpenDiary() As FrmDiary
         Dim diary = MyProject.Forms.FrmDiary
-        NoNulls(diary.AnglersDiaryDataSet.MainTable, "Weight lb", "Weight oz", "Image 1", "Image 2")
         diary.Show()
         Pump()
         Return diary
     End Function
 
-    ''' <summary>
-    ''' Mono's Binding throws on DBNull for a NumericUpDown's Value or a PictureBox's Image, where
-    ''' .NET shows nothing (README, "Under Mono"), so the tests' new rows start with a value there.
-    ''' </summary>
-    Public Sub NoNulls(table As DataTable, ParamArray columns() As String)
-        For Each name In columns
-            If table.Columns(name).DataType Is GetType(Byte()) Then
-                Using blank As New Bitmap(2, 2), stream As New MemoryStream()
-                    blank.Save(stream, Imaging.ImageFormat.Png)
-                    table.Columns(name).DefaultValue = stream.ToArray()
-                End Using
-            Else
-                table.Columns(name).DefaultValue = 0
-            End If
-        Next
-    End Sub
-
-    ''' <summary>FrmSpecies' default instance, its new rows starting with images (see NoNulls).</summary>
-    Public Function Species() As FrmSpecies
-        NoNulls(MyProject.Forms.FrmSpecies.SpeciesDataSet.Speciestable, "Image", "Image2")
-        Return MyProject.Forms.FrmSpecies
-    End Function
-
-    ''' <summary>FrmLocation's default instance, its new rows starting with an image (see NoNulls).</summary>
-    Public Function Location() As FrmLocation
-        NoNulls(MyProject.Forms.FrmLocation.LocationDataSet.location, "Image")
-        Return MyProject.Forms.FrmLocation
+    ''' <summary>Opens FrmDiary on the record of this species.</summary>
+    Public Function DiaryAt(species As String) As FrmDiary
+        Dim diary = OpenDiary()
+        diary.MainTableBindingSource.Position = Column(diary.AnglersDiaryDataSet.MainTable, "Species").IndexOf(species)
+        Return diary
     End Function
 
     ''' <summary>Adds a diary record through FrmDiary's own table and adapter; the values go by column name.</summary>

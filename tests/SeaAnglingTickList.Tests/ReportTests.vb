@@ -100,16 +100,14 @@ Public Class ReportTests
                  Assert.Contains("Report Cod", Shown(MyProject.Forms.FrmReportReviewRecords.ReportViewer1, "Species"))
                  d.BrowseImagesToolStripMenuItem.PerformClick()
                  Assert.NotEmpty(Shown(MyProject.Forms.FrmReportBrowseImages.ReportViewer1, "Image 1"))
-                 Dim species = UserSteps.Species()
+                 Dim species = MyProject.Forms.FrmSpecies
                  species.Show()
                  species.BindingNavigatorAddNewItem.PerformClick()
-                 species.BindingNavigatorMoveLastItem.PerformClick()
                  Enter(species.Species_NameTextBox, "Browse Wrasse")
                  species.Close()
-                 Dim location = UserSteps.Location()
+                 Dim location = MyProject.Forms.FrmLocation
                  location.Show()
                  location.BindingNavigatorAddNewItem.PerformClick()
-                 location.BindingNavigatorMoveLastItem.PerformClick()
                  Enter(location.Name_of_areaTextBox, "Browse Rocks")
                  location.Close()
                  d.BrowseSpeciesDatabaseToolStripMenuItem.PerformClick()

@@ -26,18 +26,26 @@ Public Class WindowTests
                  Dim d = OpenDiary()
                  Seed(d, "Date", New Date(2004, 8, 1), "Species", "List Mullet", "Location", "List Harbour")
                  Seed(d, "Date", New Date(2004, 8, 2), "Species", "List Garfish", "Location", "List Point")
+                 Dim records = d.AnglersDiaryDataSet.MainTable.Rows.Count
                  d.ListViewToolStripMenuItem.PerformClick()
                  Dim list = MyProject.Forms.FrmListView
-                 Assert.Same(list.ListViewDataSet.MainTable, CType(list.MainTableDataGridView.DataSource, BindingSource).List.Cast(Of DataRowView)().First().Row.Table)
-                 Assert.Contains("List Garfish", Column(list.ListViewDataSet.MainTable, "Species"))
-                 Dim row = Column(list.ListViewDataSet.MainTable, "Species").IndexOf("List Mullet")
-                 list.ListViewDataSet.MainTable.Rows(row)("Notes") = "grey mullet on bread"
+                 Assert.Equal(Column(list.ListViewDataSet.MainTable, "Species"), Shown(list, "Species"))
+                 ' The notes are typed into the grid, and Save is clicked while the cell is still being edited.
+                 Dim grid = list.MainTableDataGridView
+                 grid.CurrentCell = grid.Rows(Shown(list, "Species").IndexOf("List Mullet")).Cells(Cell(list, "Notes"))
+                 grid.BeginEdit(True)
+                 grid.EditingControl.Text = "grey mullet on bread"
                  list.MainTableBindingNavigatorSaveItem.PerformClick()
+                 list.Close()
+                 d.ListViewToolStripMenuItem.PerformClick()
+                 list = MyProject.Forms.FrmListView
+                 Assert.Equal(records, Shown(list, "Species").Count)
+                 Assert.Equal("grey mullet on bread", Shown(list, "Notes")(Shown(list, "Species").IndexOf("List Mullet")))
                  list.SpeciesToolStripTextBox.Text = "list g%"
                  list.By_SpeciesToolStripButton.PerformClick()
-                 Assert.Equal({"List Garfish"}, Column(list.ListViewDataSet.MainTable, "Species"))
+                 Assert.Equal({"List Garfish"}, Shown(list, "Species"))
                  list.Get_AllToolStripButton.PerformClick()
-                 Assert.Contains("grey mullet on bread", Column(list.ListViewDataSet.MainTable, "Notes"))
+                 Assert.Equal(records, Shown(list, "Species").Count)
                  list.ToolStripButton2.PerformClick()
                  Assert.False(list.TabControl1.Visible)
                  list.ToolStripButton1.PerformClick()
@@ -58,11 +66,12 @@ Public Class WindowTests
         OnUi(Sub()
                  Dim s As FrmSpecies = Nothing
                  For Each name In {"Thornback Ray", "Spotted Ray"}
-                     s = Species()
                      OpenDiary().FishDatabaseToolStripMenuItem.PerformClick()
+                     s = MyProject.Forms.FrmSpecies
                      s.BindingNavigatorAddNewItem.PerformClick()
-                     s.BindingNavigatorMoveLastItem.PerformClick()
+                     Assert.Equal("", s.Species_NameTextBox.Text)
                      Enter(s.Species_NameTextBox, name)
+                     Enter(s.HabitatTextBox, "Sandy bottoms")
                      s.SpeciestableBindingNavigatorSaveItem.PerformClick()
                      If name <> "Spotted Ray" Then s.Close()
                  Next
@@ -71,7 +80,14 @@ Public Class WindowTests
                  Assert.Equal(5, s.ImagePictureBox.Image.Width)
                  WhenFileAsked(picture)
                  s.Button7.PerformClick()
-                 Assert.Equal(5, s.Image2PictureBox.Image.Width)
+                 s.Close()
+                 ' Both pictures were kept on closing; the species before shows all its fields and no picture.
+                 s = SpeciesAt("Spotted Ray")
+                 Assert.Equal({5, 5}, {s.ImagePictureBox.Image.Width, s.Image2PictureBox.Image.Width})
+                 s.BindingNavigatorMovePreviousItem.PerformClick()
+                 Assert.Equal({"Thornback Ray", "Sandy bottoms"}, {s.Species_NameTextBox.Text, s.HabitatTextBox.Text})
+                 Assert.Equal({True, True}, {s.ImagePictureBox.Image Is Nothing, s.Image2PictureBox.Image Is Nothing})
+                 s.BindingNavigatorMoveNextItem.PerformClick()
                  s.Button6.PerformClick()
                  Assert.Null(s.Image2PictureBox.Image)
                  s.Button3.PerformClick()
@@ -82,23 +98,21 @@ Public Class WindowTests
                  s.Button5.PerformClick()
                  s.Button4.PerformClick()
                  Assert.Null(s.ImagePictureBox.Image)
-                 s.Close()
-             End Sub)
-        OnUi(Sub()
-                 Dim s = Species()
-                 s.Show()
-                 Dim table = s.SpeciesDataSet.Speciestable
-                 Assert.Contains("Spotted Ray", Column(table, "Species Name"))
+                 s.Dispose()
+                 s = SpeciesAt("Spotted Ray")
+                 Assert.Equal("Sandy bottoms", s.HabitatTextBox.Text)
+                 Assert.Equal({True, True}, {s.ImagePictureBox.Image Is Nothing, s.Image2PictureBox.Image Is Nothing})
                  s.SpeciesToolStripTextBox.Text = "thorn%"
                  s.BySpeciesToolStripButton.PerformClick()
-                 Assert.Equal({"Thornback Ray"}, Column(table, "Species Name"))
+                 Assert.Equal({"Thornback Ray", "Sandy bottoms"}, {s.Species_NameTextBox.Text, s.HabitatTextBox.Text})
+                 Assert.Equal({"Thornback Ray"}, Column(s.SpeciesDataSet.Speciestable, "Species Name"))
                  s.BindingNavigatorDeleteItem.PerformClick()
                  s.SpeciestableBindingNavigatorSaveItem.PerformClick()
                  s.ToolStripButton1.PerformClick()
                  Assert.True(MyProject.Forms.FrmReportBrowseSpecies.Visible, "browse species report")
                  s.SpeciesToolStripTextBox.Text = "%ray"
                  s.BySpeciesToolStripButton.PerformClick()
-                 Assert.Equal({"Spotted Ray"}, Column(table, "Species Name"))
+                 Assert.Equal({"Spotted Ray"}, Column(s.SpeciesDataSet.Speciestable, "Species Name"))
                  WhenShown(Of FrmPicSearch)(Sub(f) f.Close())
                  s.Button11.PerformClick()
                  Assert.Equal("Spotted Ray", g_google2)
@@ -112,35 +126,41 @@ Public Class WindowTests
         OnUi(Sub()
                  Dim l As FrmLocation = Nothing
                  For Each name In {"Kimmeridge Ledges", "Kimmeridge Bay", "Worbarrow"}
-                     l = Location()
                      OpenDiary().LocationDatabaseToolStripMenuItem.PerformClick()
+                     l = MyProject.Forms.FrmLocation
                      l.BindingNavigatorAddNewItem.PerformClick()
-                     l.BindingNavigatorMoveLastItem.PerformClick()
+                     Assert.Equal("", l.Name_of_areaTextBox.Text)
                      Enter(l.Name_of_areaTextBox, name)
+                     Enter(l.CountyTextBox, "Dorset")
                      l.LocationBindingNavigatorSaveItem.PerformClick()
                      If name <> "Worbarrow" Then l.Close()
                  Next
                  WhenFileAsked(picture)
                  l.Button2.PerformClick()
                  Assert.Equal(4, l.ImagePictureBox.Image.Width)
+                 l.LocationBindingNavigatorSaveItem.PerformClick()
+                 l.Dispose()
+                 l = LocationAt("Worbarrow")
+                 Assert.Equal(4, l.ImagePictureBox.Image.Width)
+                 l.BindingNavigatorMovePreviousItem.PerformClick()
+                 Assert.Equal({"Kimmeridge Bay", "Dorset"}, {l.Name_of_areaTextBox.Text, l.CountyTextBox.Text})
+                 Assert.Null(l.ImagePictureBox.Image)
+                 l.BindingNavigatorMoveNextItem.PerformClick()
                  Clipboard.SetText("a note, not a picture")
                  l.Button5.PerformClick()
                  Assert.Null(l.ImagePictureBox.Image)
                  l.Button3.PerformClick()
                  l.Close()
-             End Sub)
-        OnUi(Sub()
-                 Dim l = Location()
-                 l.Show()
-                 Dim table = l.LocationDataSet.location
-                 Assert.Contains("Worbarrow", Column(table, "Name of area"))
+                 l = LocationAt("Worbarrow")
+                 Assert.Null(l.ImagePictureBox.Image)
                  l.LocationToolStripTextBox.Text = "kimmeridge%"
                  l.ByLocationToolStripButton.PerformClick()
-                 Assert.Equal({"Kimmeridge Ledges", "Kimmeridge Bay"}, Column(table, "Name of area"))
+                 Assert.Equal("Kimmeridge Ledges", l.Name_of_areaTextBox.Text)
+                 Assert.Equal({"Kimmeridge Ledges", "Kimmeridge Bay"}, Column(l.LocationDataSet.location, "Name of area"))
                  l.BindingNavigatorDeleteItem.PerformClick()
                  l.LocationBindingNavigatorSaveItem.PerformClick()
                  l.ByLocationToolStripButton.PerformClick()
-                 Assert.Equal({"Kimmeridge Bay"}, Column(table, "Name of area"))
+                 Assert.Equal({"Kimmeridge Bay"}, Column(l.LocationDataSet.location, "Name of area"))
                  WhenShown(Of FrmPicSearch)(Sub(f) f.Close())
                  l.Button11.PerformClick()
                  Assert.Equal("Kimmeridge Bay", g_google2)
@@ -149,6 +169,29 @@ Public Class WindowTests
                       "If you click OK you will remove the image from the record, if you do not want to do this click CANCEL.",
                       "You are trying to delete 'nothing'"}, Messages.Take(3))
     End Sub
+
+    ''' <summary>The values that the List View's grid shows in the column of this field.</summary>
+    Private Shared Function Shown(list As FrmListView, field As String) As List(Of String)
+        Return list.MainTableDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) Convert.ToString(r.Cells(Cell(list, field)).Value)).ToList()
+    End Function
+
+    Private Shared Function Cell(list As FrmListView, field As String) As Integer
+        Return list.MainTableDataGridView.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = field).Index
+    End Function
+
+    Private Shared Function SpeciesAt(name As String) As FrmSpecies
+        Dim s = MyProject.Forms.FrmSpecies
+        s.Show()
+        s.SpeciestableBindingSource.Position = Column(s.SpeciesDataSet.Speciestable, "Species Name").IndexOf(name)
+        Return s
+    End Function
+
+    Private Shared Function LocationAt(name As String) As FrmLocation
+        Dim l = MyProject.Forms.FrmLocation
+        l.Show()
+        l.LocationBindingSource.Position = Column(l.LocationDataSet.location, "Name of area").IndexOf(name)
+        Return l
+    End Function
 
     <Fact>
     Public Sub PictureSearchOpensTheAddressBuiltFromTheNameAndGoesBack()
