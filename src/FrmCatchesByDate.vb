@@ -1,5 +1,10 @@
 Public Class FrmCatchesByDate
 
+    Public Sub New()
+        InitializeComponent()
+        MonoForm(Me)
+    End Sub
+
 
     Private Sub FrmCatchesByDate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MainTableTableAdapter.Fill(Me.CatchesByDateReportDataSet.MainTable)

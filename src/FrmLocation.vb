@@ -2,10 +2,10 @@ Public Class FrmLocation
 
     Public Sub New()
         InitializeComponent()
-        MonoBindings(Me)
+        MonoForm(Me)
     End Sub
 
-    ''' <summary>Mono's own Validate takes nothing from the controls (MdlMonoBinding).</summary>
+    ''' <summary>Mono's own Validate takes nothing from the controls (MdlMonoForms).</summary>
     Public Shadows Function Validate() As Boolean
         Return MonoValidate(Me)
     End Function

@@ -1,5 +1,10 @@
 Public Class FrmReportLocation
 
+    Public Sub New()
+        InitializeComponent()
+        MonoForm(Me)
+    End Sub
+
     Private Sub FrmReportLocation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LocationToolStripTextBox.Focus()
     End Sub

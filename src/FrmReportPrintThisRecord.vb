@@ -1,5 +1,10 @@
 Public Class FrmReportPrintThisRecord
 
+    Public Sub New()
+        InitializeComponent()
+        MonoForm(Me)
+    End Sub
+
     Private Sub FrmReportPrintThisRecord_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MainTableTableAdapter.Fill(Me.PrintThisRecordDataSet.MainTable)
         RecnoToolStripTextBox.Text = CStr(g_printrec)  'populates the textbox with global variable sent from the datagridview

@@ -1,5 +1,10 @@
 Public Class FrmReportSpeciesCatch
 
+    Public Sub New()
+        InitializeComponent()
+        MonoForm(Me)
+    End Sub
+
     Private Sub FrmReportSpeciesCatch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MainTableTableAdapter.Fill(Me.SpeciesCatchReportDataSet.MainTable)
 

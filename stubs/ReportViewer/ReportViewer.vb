@@ -25,6 +25,9 @@ Namespace Microsoft.Reporting.WinForms
         Public ReadOnly Property LocalReport As New LocalReport()
 
         Public Sub New()
+            ' The real viewer's toolbar takes a band at the top, under which the forms put their own
+            ' search strip; the rows start below both.
+            Padding = New Padding(0, 60, 0, 0)
             Controls.Add(page)
         End Sub
 

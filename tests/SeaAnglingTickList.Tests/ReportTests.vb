@@ -36,6 +36,7 @@ Public Class ReportTests
                  report.LocationToolStripTextBox.Text = "report pier%"
                  report.LocationToolStripButton.PerformClick()
                  Assert.Equal({"Report Pier"}, Shown(report.ReportViewer1, "Location"))
+                 SearchStripIsClear(report.LocationToolStrip, report.ReportViewer1)
              End Sub)
     End Sub
 
@@ -47,6 +48,7 @@ Public Class ReportTests
                  report.SpeciesToolStripTextBox.Text = "%ling"
                  report.ByspeciesToolStripButton.PerformClick()
                  Assert.Equal({"Report Ling"}, Shown(report.ReportViewer1, "Species"))
+                 SearchStripIsClear(report.ByspeciesToolStrip, report.ReportViewer1)
              End Sub)
     End Sub
 
@@ -59,6 +61,7 @@ Public Class ReportTests
                  report.Date1ToolStripTextBox.Text = "2003-04-05"
                  report.By_DateToolStripButton.PerformClick()
                  Assert.Equal({"Report Ling"}, Shown(report.ReportViewer1, "Species").Where(Function(s) s.StartsWith("Report")))
+                 SearchStripIsClear(report.By_DateToolStrip, report.ReportViewer1)
                  report.Date1ToolStripTextBox.Text = "no date"
                  report.By_DateToolStripButton.PerformClick()
                  Assert.Equal({"Report Ling"}, Shown(report.ReportViewer1, "Species").Where(Function(s) s.StartsWith("Report")))
@@ -89,6 +92,7 @@ Public Class ReportTests
                  d.MainTableBindingSource.Position = Column(d.AnglersDiaryDataSet.MainTable, "Species").IndexOf("Report Cod")
                  d.PrintThisRecordReportToolStripMenuItem.PerformClick()
                  Assert.Equal({"Report Cod"}, Shown(MyProject.Forms.FrmReportPrintThisRecord.ReportViewer1, "Species"))
+                 SearchStripIsClear(MyProject.Forms.FrmReportPrintThisRecord.GetRecNoToolStrip, MyProject.Forms.FrmReportPrintThisRecord.ReportViewer1)
              End Sub)
     End Sub
 
@@ -117,6 +121,15 @@ Public Class ReportTests
                  d.BrowseLocationDatabaseToolStripMenuItem.PerformClick()
                  Assert.True(MyProject.Forms.FrmReportBrowseSpecies.Visible)
              End Sub)
+    End Sub
+
+    ''' <summary>The form's search strip shows its boxes, and the report's caption starts below it.</summary>
+    Private Shared Sub SearchStripIsClear(strip As ToolStrip, viewer As Control)
+        For Each box In strip.Items.OfType(Of ToolStripTextBox)()
+            Assert.True(box.Width >= 100, box.Name & " is " & box.Width & " wide")
+        Next
+        Dim caption = viewer.Controls(0).Controls.OfType(Of Label)().First()
+        Assert.True(strip.FindForm().PointToClient(caption.PointToScreen(Point.Empty)).Y >= strip.Bottom, "the strip covers the caption")
     End Sub
 
     Private Shared Function AllGrids(viewer As Control) As List(Of DataGridView)

@@ -1,23 +1,32 @@
 ''' <summary>
-''' Stand-in for the data-binding members that Mono's Windows Forms lacks, so that the data windows
-''' show, keep and store their records as they do on .NET (README, "Under Mono"). On .NET it does
-''' nothing but the form's own Validate.
+''' Stand-in for the Windows Forms members that Mono lacks, so that the windows show, keep and
+''' store their records, and take their searches, as they do on .NET (README, "Under Mono"). On .NET
+''' it does nothing but the form's own Validate.
 ''' - Binding(..., formattingEnabled:=True) does not keep its argument, and a NULL picture is not
 '''   shown as no picture.
 ''' - ContainerControl.Validate and BindingSource.EndEdit take nothing from the controls.
 ''' - The navigator's Add new does not move to the new record.
 ''' - A record changed under the current position (a new number after Save) is not shown again.
 ''' - A DataGridView does not show the rows of a refill, and its new-row line adds an empty record.
-''' The windows call MonoBindings from their constructor and MonoValidate from their Validate.
+''' - A ToolStripTextBox sizes itself to its text, so an empty search box has no width.
+''' The windows call MonoForm from their constructor and the data windows MonoValidate from their
+''' Validate.
 ''' </summary>
-Module MdlMonoBinding
+Module MdlMonoForms
     Private ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
     ' What each binding last put into its control or took from it: a control whose value differs
     ' has been changed since, by the user or by the program.
     Private ReadOnly Shown As New Runtime.CompilerServices.ConditionalWeakTable(Of Binding, Runtime.CompilerServices.StrongBox(Of Object))
 
-    Public Sub MonoBindings(ByVal form As Form)
+    Public Sub MonoForm(ByVal form As Form)
         If Not OnMono Then Exit Sub
+        For Each strip In ControlsOf(Of ToolStrip)(form)
+            For Each item As ToolStripItem In strip.Items
+                ' 100 is Windows Forms' default width of a ToolStripTextBox.
+                If TypeOf item Is ToolStripTextBox AndAlso item.AutoSize Then CType(item, ToolStripTextBox).TextBox.MinimumSize = New Size(100, 0)
+            Next
+            strip.PerformLayout()
+        Next
         Dim sources As New List(Of BindingSource)
         For Each b In BindingsOf(form, Nothing)
             b.FormattingEnabled = True
@@ -90,7 +99,7 @@ Module MdlMonoBinding
     Private Iterator Function BindingsOf(ByVal form As Control, ByVal source As BindingSource) As IEnumerable(Of Binding)
         For Each c In ControlsOf(Of Control)(form)
             For Each b As Binding In c.DataBindings
-                If source Is Nothing OrElse b.DataSource Is source Then Yield b
+                If TypeOf b.DataSource Is BindingSource AndAlso (source Is Nothing OrElse b.DataSource Is source) Then Yield b
             Next
         Next
     End Function
