@@ -5,9 +5,12 @@
 ''' - Binding(..., formattingEnabled:=True) does not keep its argument, and a NULL picture is not
 '''   shown as no picture.
 ''' - ContainerControl.Validate and BindingSource.EndEdit take nothing from the controls.
-''' - The navigator's Add new does not move to the new record.
+''' - The navigator takes nothing from the controls before it moves or adds, and its Add new does
+'''   not move to the new record.
+''' - An emptied date is parsed as 1 January 0001.
 ''' - A record changed under the current position (a new number after Save) is not shown again.
-''' - A DataGridView does not show the rows of a refill, and its new-row line adds an empty record.
+''' - A DataGridView does not show the rows of a refill, its new-row line adds an empty record,
+'''   and Enter on the last row adds two, which stay, and cancels the edit of that row.
 ''' - A ToolStripTextBox sizes itself to its text, so an empty search box has no width.
 ''' The windows call MonoForm from their constructor and the data windows MonoValidate from their
 ''' Validate.
@@ -46,9 +49,23 @@ Module MdlMonoForms
                                                grid.DataSource = Nothing
                                                If source.Count > 0 Then grid.DataSource = source
                                            End Sub
+            ' Its current cell entering the new-row line puts in a record, or two, that stay when the
+            ' user leaves the line without typing: .NET drops the one that it puts in.
+            AddHandler grid.CurrentCellChanged, Sub() If form.IsHandleCreated Then form.BeginInvoke(New MethodInvoker(Sub() DropUntyped(source)))
+            ' Its new-row line then cancels the edit of the record before, which .NET has ended: a
+            ' cell's edit is ended in its record, but in a record that the line put in.
+            AddHandler grid.CellEndEdit, Sub() If Not CType(source.Current, DataRowView).IsNew Then source.EndEdit()
         Next
         For Each navigator In ControlsOf(Of BindingNavigator)(form)
             Dim source = navigator.BindingSource
+            ' .NET's navigator takes the changed fields into the record before it moves or adds:
+            ' the navigator's own handlers are hooked again, behind one that does.
+            For Each slot In {"MoveFirstItem", "MovePreviousItem", "MoveNextItem", "MoveLastItem", "AddNewItem"}.Select(Function(name) GetType(BindingNavigator).GetProperty(name))
+                Dim item As ToolStripItem = slot.GetValue(navigator)
+                slot.SetValue(navigator, Nothing)
+                AddHandler item.Click, Sub() TakeChanged(form)
+                slot.SetValue(navigator, item)
+            Next
             ' The new record is the last one, where .NET's AddNew moves to.
             AddHandler navigator.AddNewItem.Click, Sub() source.Position = source.Count - 1
         Next
@@ -56,16 +73,18 @@ Module MdlMonoForms
 
     ''' <summary>Writes every field changed since it was shown into the record, then validates the form.</summary>
     Public Function MonoValidate(ByVal form As ContainerControl) As Boolean
-        If OnMono Then
-            For Each grid In ControlsOf(Of DataGridView)(form)
-                grid.EndEdit()
-            Next
-            For Each b In BindingsOf(form, Nothing)
-                If Changed(b) Then b.WriteValue()
-            Next
-        End If
+        If OnMono Then TakeChanged(form)
         Return form.Validate()
     End Function
+
+    Private Sub TakeChanged(ByVal form As Control)
+        For Each grid In ControlsOf(Of DataGridView)(form)
+            grid.EndEdit()
+        Next
+        For Each b In BindingsOf(form, Nothing)
+            If Changed(b) Then b.WriteValue()
+        Next
+    End Sub
 
     ''' <summary>Shows the current record again when it changes under the window, leaving what was changed in it.</summary>
     Private Sub ListChanged(ByVal form As Control, ByVal source As BindingSource, ByVal e As ComponentModel.ListChangedEventArgs)
@@ -89,7 +108,17 @@ Module MdlMonoForms
     ''' </summary>
     Private Sub Parsing(ByVal sender As Object, ByVal e As ConvertEventArgs)
         Dim b As Binding = sender
-        If Not Changed(b) Then e.Value = b.BindingManagerBase.GetItemProperties()(b.BindingMemberInfo.BindingField).GetValue(b.BindingManagerBase.Current)
+        Dim field = b.BindingManagerBase.GetItemProperties()(b.BindingMemberInfo.BindingField)
+        ' .NET does not parse an emptied date, where Mono makes it 1 January 0001: the record keeps its date.
+        If Not Changed(b) OrElse (field.PropertyType Is GetType(Date) AndAlso Equals(e.Value, "")) Then e.Value = field.GetValue(b.BindingManagerBase.Current)
+    End Sub
+
+    ''' <summary>Drops the records put in and left with nothing typed, but the current one.</summary>
+    Private Sub DropUntyped(ByVal source As BindingSource)
+        For Each record In source.List.Cast(Of DataRowView)().Where(Function(r) r IsNot source.Current AndAlso r.Row.RowState = DataRowState.Added AndAlso
+            r.Row.Table.Columns.Cast(Of DataColumn)().All(Function(c) c.AutoIncrement OrElse Equals(r.Row(c), c.DefaultValue))).ToList()
+            record.Delete()
+        Next
     End Sub
 
     Private Function Changed(ByVal b As Binding) As Boolean

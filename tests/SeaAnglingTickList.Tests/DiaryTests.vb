@@ -47,6 +47,45 @@ Public Class DiaryTests
     End Sub
 
     <Fact>
+    Public Sub FieldStillBeingTypedIsKeptWhenTheNavigatorMovesOrAdds()
+        OnUi(Sub()
+                 Dim d = OpenDiary()
+                 Seed(d, "Date", New Date(2011, 5, 1), "Species", "Moved Bass")
+                 Seed(d, "Date", New Date(2011, 5, 2), "Species", "Moved Pollack")
+                 d.MainTableBindingSource.Position = Column(d.AnglersDiaryDataSet.MainTable, "Species").IndexOf("Moved Bass")
+                 d.NotesTextBox.Focus()
+                 d.NotesTextBox.Text = "wreck mark"
+                 d.BindingNavigatorMoveNextItem.PerformClick()
+                 d.BindingNavigatorMovePreviousItem.PerformClick()
+                 Assert.Equal("wreck mark", d.NotesTextBox.Text)
+                 d.BindingNavigatorMoveNextItem.PerformClick()
+                 d.Others_PresentTextBox.Focus()
+                 d.Others_PresentTextBox.Text = "Tom"
+                 d.BindingNavigatorAddNewItem.PerformClick()
+                 Enter(d.DateTextBox, "2011-05-03")
+                 Enter(d.SpeciesTextBox, "Added Wrasse")
+                 d.MainTableBindingNavigatorSaveItem.PerformClick()
+                 d.Dispose()
+                 Assert.Equal("wreck mark", DiaryAt("Moved Bass").NotesTextBox.Text)
+                 Assert.Equal("Tom", DiaryAt("Moved Pollack").Others_PresentTextBox.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EmptiedDateIsRefusedAndTheRecordKeepsItsDate()
+        OnUi(Sub()
+                 Dim d = OpenDiary()
+                 Seed(d, "Date", New Date(2011, 6, 1), "Species", "Undated Mackerel")
+                 d = DiaryAt("Undated Mackerel")
+                 Enter(d.DateTextBox, "")
+                 d.MainTableBindingNavigatorSaveItem.PerformClick()
+                 d.Close()
+                 Assert.Equal(New Date(2011, 6, 1), CDate(DiaryAt("Undated Mackerel").DateTextBox.Text))
+             End Sub)
+        Assert.Equal({"You must enter a date for your record before you save it"}, Messages)
+    End Sub
+
+    <Fact>
     Public Sub SavingARecordChangedMeanwhileReportsTheConcurrencyError()
         OnUi(Sub()
                  Dim d = OpenDiary()

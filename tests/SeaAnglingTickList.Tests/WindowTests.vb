@@ -61,6 +61,45 @@ Public Class WindowTests
     End Sub
 
     <Fact>
+    Public Sub ListViewEnterOnTheLastRowAddsOnlyWhatIsTypedOnTheNewLine()
+        OnUi(Sub()
+                 Dim d = OpenDiary()
+                 Seed(d, "Date", New Date(2004, 9, 1), "Species", "Entered Bream")
+                 Dim records = d.AnglersDiaryDataSet.MainTable.Rows.Count
+                 Dim last = ""
+                 For Each typed In {"", "new line"}
+                     d.ListViewToolStripMenuItem.PerformClick()
+                     Dim list = MyProject.Forms.FrmListView
+                     Dim grid = list.MainTableDataGridView
+                     grid.CurrentCell = grid.Rows(grid.NewRowIndex - 1).Cells(Cell(list, "Notes"))
+                     last = Shown(list, "Records No").Last()
+                     grid.BeginEdit(True)
+                     grid.EditingControl.Text = "last row"
+                     PressEnter(grid)
+                     If typed <> "" Then
+                         grid.BeginEdit(True)
+                         grid.EditingControl.Text = typed
+                     End If
+                     grid.CurrentCell = grid.Rows(0).Cells(Cell(list, "Notes"))
+                     Pump()
+                     list.MainTableBindingNavigatorSaveItem.PerformClick()
+                     list.Close()
+                 Next
+                 d.ListViewToolStripMenuItem.PerformClick()
+                 Dim table = MyProject.Forms.FrmListView.ListViewDataSet.MainTable
+                 Assert.Equal(records + 1, table.Rows.Count)
+                 Assert.Equal("last row", Column(table, "Notes")(Column(table, "Records No").IndexOf(last)))
+                 Assert.Contains("new line", Column(table, "Notes"))
+             End Sub)
+    End Sub
+
+    ''' <summary>The Enter key in the cell being edited, as the grid's own key handling takes it.</summary>
+    Private Shared Sub PressEnter(grid As DataGridView)
+        GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Keys.Enter})
+        Pump()
+    End Sub
+
+    <Fact>
     Public Sub SpeciesDatabaseKeepsSearchesAndDeletesSpeciesWithTheirImages()
         Dim picture = PictureFile("species.png", 5)
         OnUi(Sub()
