@@ -9,14 +9,22 @@
 '''   not move to the new record.
 ''' - An emptied date is parsed as 1 January 0001.
 ''' - A record changed under the current position (a new number after Save) is not shown again.
-''' - A DataGridView does not show the rows of a refill, its new-row line adds an empty record,
-'''   and Enter on the last row adds two, which stay, and cancels the edit of that row.
+''' - A DataGridView does not show the rows of a refill. Its new-row line puts in a record as soon
+'''   as it is entered, two when entered from the last row, and keeps them when left untyped. It
+'''   adds a line each time its list reports a new record, which Mono's list does twice. An edit
+'''   ended in the record that the line put in cancels that record and can end the program.
 ''' - A ToolStripTextBox sizes itself to its text, so an empty search box has no width.
 ''' The windows call MonoForm from their constructor and the data windows MonoValidate from their
 ''' Validate.
 ''' </summary>
 Module MdlMonoForms
     Private ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
+    ' Mono's grid notes in new_row_editing that the record its new-row line put in takes the line's
+    ' place; PrepareEditingRow shows the line again.
+    Private ReadOnly Inside As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+    Private ReadOnly NewRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Inside)
+    Private ReadOnly PrepareEditingRow As Reflection.MethodInfo = GetType(DataGridView).GetMethod("PrepareEditingRow", Inside)
+    Private ReadOnly RemoveRow As Reflection.MethodInfo = GetType(DataGridViewRowCollection).GetMethod("RemoveInternal", Inside)
     ' What each binding last put into its control or took from it: a control whose value differs
     ' has been changed since, by the user or by the program.
     Private ReadOnly Shown As New Runtime.CompilerServices.ConditionalWeakTable(Of Binding, Runtime.CompilerServices.StrongBox(Of Object))
@@ -44,17 +52,28 @@ Module MdlMonoForms
             Dim source As BindingSource = grid.DataSource
             ' Mono's grid keeps the rows it was bound to, and bound while a refill is under way it
             ' puts its new-row line into the refill as an empty record: it is bound again once filled.
+            ' A record put in is reported again when it is ended: the line that the grid adds then,
+            ' the last, is taken out.
             AddHandler source.ListChanged, Sub(sender, e)
+                                               If e.ListChangedType = ComponentModel.ListChangedType.ItemAdded AndAlso
+                                                  grid.Rows.Count > source.Count + If(NewRowEditing.GetValue(grid), 0, 1) Then RemoveRow.Invoke(grid.Rows, {grid.Rows(grid.Rows.Count - 1)})
                                                If e.ListChangedType <> ComponentModel.ListChangedType.Reset Then Exit Sub
                                                grid.DataSource = Nothing
                                                If source.Count > 0 Then grid.DataSource = source
                                            End Sub
-            ' Its current cell entering the new-row line puts in a record, or two, that stay when the
-            ' user leaves the line without typing: .NET drops the one that it puts in.
+            ' Its current cell entering the new-row line puts in a record that stays when the user
+            ' leaves the line without typing: .NET drops the one that it puts in.
             AddHandler grid.CurrentCellChanged, Sub() If form.IsHandleCreated Then form.BeginInvoke(New MethodInvoker(Sub() DropUntyped(source)))
-            ' Its new-row line then cancels the edit of the record before, which .NET has ended: a
-            ' cell's edit is ended in its record, but in a record that the line put in.
-            AddHandler grid.CellEndEdit, Sub() If Not CType(source.Current, DataRowView).IsNew Then source.EndEdit()
+            ' Entered from the last row, the line takes the current cell away as it goes and puts in
+            ' a second record: the current cell steps back to the last row first, as a click does.
+            AddHandler grid.CurrentCellChanged, Sub() If grid.CurrentCellAddress.Y > 0 AndAlso grid.CurrentCellAddress.Y = grid.NewRowIndex AndAlso
+                                                    Not NewRowEditing.GetValue(grid) Then grid.CurrentCell = grid(grid.CurrentCellAddress.X, grid.NewRowIndex - 1)
+            ' The record that the line put in is then a record like any other, with the line below
+            ' it, as a fresh bind shows it.
+            AddHandler grid.UserAddedRow, Sub()
+                                              NewRowEditing.SetValue(grid, False)
+                                              PrepareEditingRow.Invoke(grid, {False, False})
+                                          End Sub
         Next
         For Each navigator In ControlsOf(Of BindingNavigator)(form)
             Dim source = navigator.BindingSource
@@ -113,9 +132,12 @@ Module MdlMonoForms
         If Not Changed(b) OrElse (field.PropertyType Is GetType(Date) AndAlso Equals(e.Value, "")) Then e.Value = field.GetValue(b.BindingManagerBase.Current)
     End Sub
 
-    ''' <summary>Drops the records put in and left with nothing typed, but the current one.</summary>
+    ''' <summary>Drops the records put in and left with nothing typed, but the current one, once none is being put in.</summary>
     Private Sub DropUntyped(ByVal source As BindingSource)
-        For Each record In source.List.Cast(Of DataRowView)().Where(Function(r) r IsNot source.Current AndAlso r.Row.RowState = DataRowState.Added AndAlso
+        Dim current As DataRowView = source.Current
+        ' Mono's grid cancels the record being put in when a record before it goes.
+        If current IsNot Nothing AndAlso current.IsNew Then Exit Sub
+        For Each record In source.List.Cast(Of DataRowView)().Where(Function(r) r IsNot current AndAlso r.Row.RowState = DataRowState.Added AndAlso
             r.Row.Table.Columns.Cast(Of DataColumn)().All(Function(c) c.AutoIncrement OrElse Equals(r.Row(c), c.DefaultValue))).ToList()
             record.Delete()
         Next

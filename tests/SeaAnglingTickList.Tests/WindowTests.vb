@@ -61,42 +61,50 @@ Public Class WindowTests
     End Sub
 
     <Fact>
-    Public Sub ListViewEnterOnTheLastRowAddsOnlyWhatIsTypedOnTheNewLine()
+    Public Sub ListViewKeepsTheRecordsTypedOnItsNewRowLine()
         OnUi(Sub()
                  Dim d = OpenDiary()
                  Seed(d, "Date", New Date(2004, 9, 1), "Species", "Entered Bream")
-                 Dim records = d.AnglersDiaryDataSet.MainTable.Rows.Count
-                 Dim last = ""
-                 For Each typed In {"", "new line"}
-                     d.ListViewToolStripMenuItem.PerformClick()
-                     Dim list = MyProject.Forms.FrmListView
-                     Dim grid = list.MainTableDataGridView
-                     grid.CurrentCell = grid.Rows(grid.NewRowIndex - 1).Cells(Cell(list, "Notes"))
-                     last = Shown(list, "Records No").Last()
-                     grid.BeginEdit(True)
-                     grid.EditingControl.Text = "last row"
-                     PressEnter(grid)
-                     If typed <> "" Then
-                         grid.BeginEdit(True)
-                         grid.EditingControl.Text = typed
-                     End If
-                     grid.CurrentCell = grid.Rows(0).Cells(Cell(list, "Notes"))
-                     Pump()
-                     list.MainTableBindingNavigatorSaveItem.PerformClick()
-                     list.Close()
-                 Next
                  d.ListViewToolStripMenuItem.PerformClick()
-                 Dim table = MyProject.Forms.FrmListView.ListViewDataSet.MainTable
-                 Assert.Equal(records + 1, table.Rows.Count)
-                 Assert.Equal("last row", Column(table, "Notes")(Column(table, "Records No").IndexOf(last)))
-                 Assert.Contains("new line", Column(table, "Notes"))
+                 Dim list = MyProject.Forms.FrmListView
+                 Dim grid = list.MainTableDataGridView
+                 Dim records = Shown(list, "Species").Count
+                 ' Two records typed on the new-row line, each left by a click on the first row; the
+                 ' second line is clicked twice, the second time when it has moved down a row.
+                 For Each clicks In {1, 2}
+                     For click = 1 To clicks
+                         grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(Cell(list, "Location"))
+                     Next
+                     TypeInto(grid, {"Line Cove" & vbTab & "Line Wrasse", "Line Chesil" & vbTab & "Line Cod"}(clicks - 1))
+                     grid.CurrentCell = grid.Rows(0).Cells(Cell(list, "Location"))
+                     Pump()
+                 Next
+                 ' Enter on the last row goes on to the new-row line, and Save is clicked from there.
+                 grid.CurrentCell = grid.Rows(grid.NewRowIndex - 1).Cells(Cell(list, "Notes"))
+                 TypeInto(grid, "last row" & vbCr & "new line" & vbTab)
+                 list.MainTableBindingNavigatorSaveItem.PerformClick()
+                 list.Close()
+                 d.ListViewToolStripMenuItem.PerformClick()
+                 list = MyProject.Forms.FrmListView
+                 Dim species = Shown(list, "Species")
+                 Assert.Equal(records + 3, species.Count)
+                 Assert.Equal("Line Cove", Shown(list, "Location")(species.IndexOf("Line Wrasse")))
+                 Assert.Equal("Line Chesil", Shown(list, "Location")(species.IndexOf("Line Cod")))
+                 Assert.Equal("last row", Shown(list, "Notes")(species.IndexOf("Line Cod")))
+                 Assert.Single(Shown(list, "Notes").Where(Function(n) n = "new line"))
              End Sub)
     End Sub
 
-    ''' <summary>The Enter key in the cell being edited, as the grid's own key handling takes it.</summary>
-    Private Shared Sub PressEnter(grid As DataGridView)
-        GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Keys.Enter})
-        Pump()
+    ''' <summary>Keys typed into the grid as its message loop hands them on: each key down, then the character that it types.</summary>
+    Private Shared Sub TypeInto(grid As DataGridView, keys As String)
+        For Each key In keys
+            For Each m In If(key = vbTab OrElse key = vbCr, {(&H100, AscW(key))}, {(&H100, AscW(Char.ToUpper(key))), (&H102, AscW(key))})
+                Dim target = If(grid.IsCurrentCellInEditMode, grid.EditingControl, grid)
+                Dim msg = Message.Create(target.Handle, m.Item1, New IntPtr(m.Item2), IntPtr.Zero)
+                If Not target.PreProcessMessage(msg) Then target.WindowTarget.OnMessage(msg)
+            Next
+            Pump(20)
+        Next
     End Sub
 
     <Fact>
