@@ -10,9 +10,10 @@
 ''' - An emptied date is parsed as 1 January 0001.
 ''' - A record changed under the current position (a new number after Save) is not shown again.
 ''' - A DataGridView does not show the rows of a refill. Its new-row line puts in a record as soon
-'''   as it is entered, two when entered from the last row, and keeps them when left untyped. It
-'''   adds a line each time its list reports a new record, which Mono's list does twice. An edit
-'''   ended in the record that the line put in cancels that record and can end the program.
+'''   as it is entered, two when entered from the last row or on a list with none, and keeps them
+'''   when left untyped. It adds a line each time its list reports a new record, which Mono's list
+'''   does twice. An edit ended in the record that the line put in cancels that record and can end
+'''   the program.
 ''' - A ToolStripTextBox sizes itself to its text, so an empty search box has no width.
 ''' The windows call MonoForm from their constructor and the data windows MonoValidate from their
 ''' Validate.
@@ -51,7 +52,8 @@ Module MdlMonoForms
         For Each grid In ControlsOf(Of DataGridView)(form)
             Dim source As BindingSource = grid.DataSource
             ' Mono's grid keeps the rows it was bound to, and bound while a refill is under way it
-            ' puts its new-row line into the refill as an empty record: it is bound again once filled.
+            ' puts its new-row line into the refill as an empty record: it is bound again once filled,
+            ' and a list left empty once the refill is over, so that its new-row line puts in records.
             ' A record put in is reported again when it is ended: the line that the grid adds then,
             ' the last, is taken out.
             AddHandler source.ListChanged, Sub(sender, e)
@@ -59,20 +61,30 @@ Module MdlMonoForms
                                                   grid.Rows.Count > source.Count + If(NewRowEditing.GetValue(grid), 0, 1) Then RemoveRow.Invoke(grid.Rows, {grid.Rows(grid.Rows.Count - 1)})
                                                If e.ListChangedType <> ComponentModel.ListChangedType.Reset Then Exit Sub
                                                grid.DataSource = Nothing
-                                               If source.Count > 0 Then grid.DataSource = source
+                                               If source.Count > 0 Then
+                                                   grid.DataSource = source
+                                               ElseIf form.IsHandleCreated Then
+                                                   form.BeginInvoke(New MethodInvoker(Sub() If grid.DataSource Is Nothing Then grid.DataSource = source))
+                                               End If
                                            End Sub
             ' Its current cell entering the new-row line puts in a record that stays when the user
             ' leaves the line without typing: .NET drops the one that it puts in.
             AddHandler grid.CurrentCellChanged, Sub() If form.IsHandleCreated Then form.BeginInvoke(New MethodInvoker(Sub() DropUntyped(source)))
             ' Entered from the last row, the line takes the current cell away as it goes and puts in
-            ' a second record: the current cell steps back to the last row first, as a click does.
-            AddHandler grid.CurrentCellChanged, Sub() If grid.CurrentCellAddress.Y > 0 AndAlso grid.CurrentCellAddress.Y = grid.NewRowIndex AndAlso
-                                                    Not NewRowEditing.GetValue(grid) Then grid.CurrentCell = grid(grid.CurrentCellAddress.X, grid.NewRowIndex - 1)
+            ' a second record: the current cell steps back to the last row first, as a click does. With
+            ' no row above the line it leaves the grid, and comes back to its column on the new record.
+            Dim column = 0
+            AddHandler grid.CurrentCellChanged, Sub()
+                                                    If grid.CurrentCellAddress.Y <> source.Count OrElse grid.CurrentCellAddress.Y <> grid.NewRowIndex OrElse NewRowEditing.GetValue(grid) Then Exit Sub
+                                                    column = grid.CurrentCellAddress.X
+                                                    grid.CurrentCell = If(grid.NewRowIndex > 0, grid(column, grid.NewRowIndex - 1), Nothing)
+                                                End Sub
             ' The record that the line put in is then a record like any other, with the line below
             ' it, as a fresh bind shows it.
             AddHandler grid.UserAddedRow, Sub()
                                               NewRowEditing.SetValue(grid, False)
                                               PrepareEditingRow.Invoke(grid, {False, False})
+                                              If grid.CurrentCellAddress.Y = 0 Then grid.CurrentCell = grid(column, 0)
                                           End Sub
         Next
         For Each navigator In ControlsOf(Of BindingNavigator)(form)

@@ -83,11 +83,19 @@ Public Class WindowTests
                  grid.CurrentCell = grid.Rows(grid.NewRowIndex - 1).Cells(Cell(list, "Notes"))
                  TypeInto(grid, "last row" & vbCr & "new line" & vbTab)
                  list.MainTableBindingNavigatorSaveItem.PerformClick()
+                 ' A search that finds nothing leaves the line alone, and a record typed on it is kept.
+                 list.SpeciesToolStripTextBox.Text = "Line Haddock"
+                 list.By_SpeciesToolStripButton.PerformClick()
+                 Pump()
+                 grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(Cell(list, "Species"))
+                 TypeInto(grid, "Line Haddock")
+                 list.MainTableBindingNavigatorSaveItem.PerformClick()
                  list.Close()
                  d.ListViewToolStripMenuItem.PerformClick()
                  list = MyProject.Forms.FrmListView
                  Dim species = Shown(list, "Species")
-                 Assert.Equal(records + 3, species.Count)
+                 Assert.Equal(records + 4, species.Count)
+                 Assert.Contains("Line Haddock", species)
                  Assert.Equal("Line Cove", Shown(list, "Location")(species.IndexOf("Line Wrasse")))
                  Assert.Equal("Line Chesil", Shown(list, "Location")(species.IndexOf("Line Cod")))
                  Assert.Equal("last row", Shown(list, "Notes")(species.IndexOf("Line Cod")))
