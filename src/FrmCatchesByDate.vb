@@ -8,6 +8,7 @@ Public Class FrmCatchesByDate
 
     Private Sub FrmCatchesByDate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MainTableTableAdapter.Fill(Me.CatchesByDateReportDataSet.MainTable)
+        Me.ReportViewer1.RefreshReport()
 
 
     End Sub
