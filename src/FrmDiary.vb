@@ -314,6 +314,6 @@ Partial Public Class FrmDiary
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Any result other than Cancel loads the chosen file into the first picture, replacing any
         ' current image.
-        If Not OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Image_1PictureBox.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+        If Not OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Image_1PictureBox.Image = System.Drawing.Image.FromStream(New MemoryStream(File.ReadAllBytes(OpenFileDialog1.FileName)))
     End Sub
 End Class
