@@ -48,8 +48,9 @@ Public Class FrmLocation
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         'This sub allows for the loading of an image onto the image box from a specifed file.
         If OpenFileDialog1.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
-            ' Image.FromFile keeps the file locked until the image is disposed.
-            ImagePictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+            Dim oldImage As Image = ImagePictureBox.Image
+            ImagePictureBox.Image = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
@@ -92,9 +93,13 @@ Public Class FrmLocation
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'This button sends the location data entered in the form into a variable
         'in the global variables.
+        Dim recNo As Integer
+        If Not Integer.TryParse(Record_NoTextBox.Text, recNo) Then
+            MsgBox("No Location Selected")
+            Exit Sub
+        End If
         g_location = Name_of_areaTextBox.Text & " , " & CountyTextBox.Text & " , " & CountryTextBox.Text & " , " & NotesTextBox.Text
-        ' CInt throws if Record No is blank.
-        g_locationnum = CInt(Record_NoTextBox.Text)
+        g_locationnum = recNo
         g_satnavs = Sat_Nav_PositionTextBox.Text
         g_gridrefs = Grid_ReferenceTextBox.Text
         g_shoreboat = Shore_or_BoatComboBox.Text
