@@ -72,7 +72,9 @@ Public Class FrmSpecies
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
-        ImagePictureBox.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+        Dim oldImage As System.Drawing.Image = ImagePictureBox.Image
+        ImagePictureBox.Image = System.Drawing.Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
     End Sub
 
@@ -146,7 +148,9 @@ Public Class FrmSpecies
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
-        Image2PictureBox.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+        Dim oldImage As System.Drawing.Image = Image2PictureBox.Image
+        Image2PictureBox.Image = System.Drawing.Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
