@@ -32,14 +32,14 @@ Module MdlReInstall
                 Exit Sub
             End If
 
-            ' Only three exception types are caught; each shows a message and the loop asks again.
+            ' Only four exception types are caught; each shows a message and the loop asks again.
             ' Any other exception leaves the method with install.txt still in place.
             Try
                 ' BaitList.txt is probed at the root of A, C, D, E, F and H, in that order; G is
                 ' not checked. Any hit reaches relbait, and no hit skips to relbait2, so a missing
                 ' bait list never stops the database restore. The copy uses drivelet, not the
-                ' drive where the probe found the file. A hit on C with drivelet E still copies
-                ' from E and can raise FileNotFoundException.
+                ' drive where the probe found the file, and is skipped when the chosen drive has
+                ' no bait list.
                 Dim pathstring As String = "a:\BaitList.txt"
                 Dim fileexist As Boolean = System.IO.File.Exists(pathstring)
                 ' A hit on A falls through to relbait without a GoTo.
@@ -75,6 +75,9 @@ Module MdlReInstall
 ' Copies BaitList.txt from the chosen drive's root into a fixed folder under C:\Program Files,
 ' overwriting any copy there. This target does not follow AppDomain.CurrentDomain.BaseDirectory.
 relbait:
+                If Not System.IO.File.Exists(drivelet & ":\BaitList.txt") Then
+                    GoTo relbait2
+                End If
                 If drivelet = "A" Then
                     Dim fromPath As String = "a:\BaitList.txt"
                     Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\BaitList.txt"
@@ -107,9 +110,16 @@ relbait:
                 End If
 ' Always reached, whether or not the bait list was copied. Files go in this order, each
 ' overwriting its target: AnglersDiary.mdf, AnglersDiary_log.ldf, Location.mdf, Location_log.ldf,
-' Species.mdf, Species_log.ldf. A missing file stops the sequence at that point, and files copied
-' earlier in the same pass stay replaced. The next pass starts again from the probe.
+' Species.mdf, Species_log.ldf. A database file missing from the chosen drive stops the pass
+' before any of them is copied. The next pass starts again from the probe.
 relbait2:
+                If Len(drivelet) = 1 AndAlso "ACDEFH".Contains(drivelet) AndAlso System.IO.Directory.Exists(drivelet & ":\") Then
+                    For Each dbFile As String In New String() {"AnglersDiary.mdf", "AnglersDiary_log.ldf", "Location.mdf", "Location_log.ldf", "Species.mdf", "Species_log.ldf"}
+                        If Not System.IO.File.Exists(drivelet & ":\" & dbFile) Then
+                            Throw New FileNotFoundException(dbFile, drivelet & ":\" & dbFile)
+                        End If
+                    Next
+                End If
                 If drivelet = "A" Then
                     Dim fromPath As String = "a:\AnglersDiary.mdf"
                     Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary.mdf"
@@ -313,6 +323,9 @@ relbait2:
                 ' Only the drive root is searched, so a file inside a folder on the drive is not
                 ' found.
                 MsgBox("!!THE FILE COULD NOT BE FOUND ON THIS DRIVE, CHECK THAT IT IS NOT IN A FOLDER!!")
+            Catch ioException As IOException
+                ' Raised when the drive is not ready or a file is in use.
+                MsgBox("!!THE DRIVE IS NOT READY OR A FILE IS IN USE!!, Try again with another drive letter")
             End Try
         Loop
         ' drivelet holds the letter that completed the copy. C is shown as C:\, the others as, for
