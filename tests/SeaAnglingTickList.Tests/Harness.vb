@@ -134,9 +134,18 @@ Public Module Harness
 
     ''' <summary>On the UI thread: answers the next file dialog with this file.</summary>
     Public Sub WhenFileAsked(file As String)
+        ' Mono's file dialog draws picture thumbnails on a thread that waits for this one while it
+        ' holds a lock that closing the dialog takes: the answer waits until they are drawn.
         WhenShown(Of Form)(Sub(dialog)
-                               dialog.Controls.OfType(Of ComboBox)().Last(Function(c) c.GetType() Is GetType(ComboBox)).Text = file
-                               dialog.AcceptButton.PerformClick()
+                               Dim drawn As New Timer() With {.Interval = 1000}
+                               polls.Add(drawn)
+                               AddHandler drawn.Tick,
+                                   Sub()
+                                       drawn.Dispose()
+                                       dialog.Controls.OfType(Of ComboBox)().Last(Function(c) c.GetType() Is GetType(ComboBox)).Text = file
+                                       dialog.AcceptButton.PerformClick()
+                                   End Sub
+                               drawn.Start()
                            End Sub)
     End Sub
 
