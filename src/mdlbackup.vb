@@ -459,6 +459,9 @@ Module MdlBackup
             Catch ex As UnauthorizedAccessException
                 MsgBox("!!SYSTEM SECURITY IS PREVENTING YOU WRITING TO THIS DRIVE!!, Try again with another drive letter, preferably an external drive i.e a USB Flash drive. If you are using Windows Vista you may need to turn off 'User Account Control'")
 
+            Catch ex As System.IO.IOException
+                ' Raised when the drive is not ready or a file is in use.
+                MsgBox("!!THE DRIVE IS NOT READY OR A FILE IS IN USE!!, Try again with another drive letter")
 
             End Try
 
