@@ -7,6 +7,7 @@ Public Class FrmReportSpeciesCatch
 
     Private Sub FrmReportSpeciesCatch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MainTableTableAdapter.Fill(Me.SpeciesCatchReportDataSet.MainTable)
+        Me.ReportViewer1.RefreshReport()
 
     End Sub
 
