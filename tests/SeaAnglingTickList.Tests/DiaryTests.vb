@@ -142,6 +142,11 @@ Public Class DiaryTests
                  Enter(d.SpeciesTextBox, "Tub Gurnard")
                  d.Button2.PerformClick()
                  Dim l = MyProject.Forms.FrmLocation
+                 ' A search that finds no location leaves nothing to choose.
+                 l.LocationToolStripTextBox.Text = "Nowhere%"
+                 l.ByLocationToolStripButton.PerformClick()
+                 l.Button1.PerformClick()
+                 Assert.True(l.Visible)
                  ' The location deleted last leaves a gap, so the next new number comes from the database.
                  For Each area In {"Chesil Beach", "Lost Cove"}
                      l.BindingNavigatorAddNewItem.PerformClick()
@@ -176,7 +181,7 @@ Public Class DiaryTests
                  d.LocationRecNoTextBox.Text = ""
                  Raise(d.Label1, "Click")
              End Sub)
-        Assert.Equal({"This record was not entered using the 'Get location button' further details are not available"}, Messages)
+        Assert.Equal({"No Location Selected", "This record was not entered using the 'Get location button' further details are not available"}, Messages)
     End Sub
 
     <Fact>

@@ -57,6 +57,7 @@ Public Class ReportTests
         OnUi(Sub()
                  Diary().CatchesByDateToolStripMenuItem.PerformClick()
                  Dim report = MyProject.Forms.FrmCatchesByDate
+                 Assert.Contains("Report Cod", Shown(report.ReportViewer1, "Species"))
                  report._dateToolStripTextBox.Text = "2003-03-03"
                  report.Date1ToolStripTextBox.Text = "2003-04-05"
                  report.By_DateToolStripButton.PerformClick()
