@@ -1,4 +1,0 @@
-Partial Class FrmDiary
-    Inherits System.Windows.Forms.Form
-
-End Class
