@@ -5,8 +5,7 @@ Partial Public Class FrmDiary
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         'confirm user input
         Dim msg As String = MsgBox("If you click OK you will remove the image from the record, if you do not want to do this click CANCEL.", MsgBoxStyle.OkCancel)
-        ' 2 is the value of MsgBoxResult.Cancel, so Cancel leaves the record as it is.
-        If msg = 2 Then Exit Sub
+        If msg = MsgBoxResult.Cancel Then Exit Sub
         'delete the image from the current record
 
         Try
@@ -38,7 +37,7 @@ Partial Public Class FrmDiary
         Else
             'if image exists message appears ot leave or overwrite image
             Dim msg As Integer = MsgBox("Are you sure you want to overwrite the current image?", MsgBoxStyle.OkCancel)
-            If msg = 2 Then Exit Sub
+            If msg = MsgBoxResult.Cancel Then Exit Sub
         End If
 
         'then copy
@@ -354,7 +353,7 @@ Partial Public Class FrmDiary
 
     Private Sub BackUpDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackUpDatabaseToolStripMenuItem.Click
         Dim msg As String = MsgBox("To make a backup and prepare the Database the program needs to be closed, click OK to continue", MsgBoxStyle.OkCancel)
-        If msg = 2 Then Exit Sub
+        If msg = MsgBoxResult.Cancel Then Exit Sub
 
         Const strPath As String = "backup.txt"
         ' Only the presence of this empty marker file in the program folder matters, since nothing
@@ -369,7 +368,7 @@ Partial Public Class FrmDiary
 
     Private Sub ReInstallDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReInstallDatabaseToolStripMenuItem.Click
         Dim msg As String = MsgBox("WARNING! This operation loads the database files from a backup copy, it will overwrite the Database you are currently using, the program needs to be closed to prepare the files, click OK to continue or cancel if you are not sure!", MsgBoxStyle.OkCancel)
-        If msg = 2 Then Exit Sub
+        If msg = MsgBoxResult.Cancel Then Exit Sub
 
         Const strPath As String = "install.txt"
         ' Empty marker file that asks for a restore from backup at the next start. It is created

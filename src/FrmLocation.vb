@@ -61,9 +61,7 @@ Public Class FrmLocation
             ImagePictureBox.Image = bmp
         Else
             Dim result As Integer = MsgBox("Are you sure you want to overwrite the current image?", MsgBoxStyle.OkCancel)
-            ' Cancel has the same value in MsgBoxResult and DialogResult, so this comparison
-            ' holds.
-            If result = Windows.Forms.DialogResult.Cancel Then Exit Sub
+            If result = MsgBoxResult.Cancel Then Exit Sub
             Dim bmp As Bitmap = Clipboard.GetDataObject.GetData("Bitmap")
             ImagePictureBox.Image = bmp
         End If
