@@ -21,7 +21,6 @@ Partial Public Class FrmDiary
             Me.MainTableBindingSource.EndEdit()
             Me.MainTableTableAdapter.Update(Me.AnglersDiaryDataSet.MainTable)
         Catch ex As NullReferenceException
-            Dim st1 As NullReferenceException = ex
             MsgBox("You are trying to delete 'nothing'")
         End Try
 
@@ -517,26 +516,14 @@ Partial Public Class FrmDiary
     End Sub
 
     Private Sub Weight_lbNumericUpDown_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Weight_lbNumericUpDown.Leave
-        Dim a As String = ""
-        Dim b As String = ""
-
-        a = Weight_lbNumericUpDown.Text
-        b = Weight_ozNumericUpDown.Text
-
         ' Both spinners are read whenever either one loses focus. For example, 5 and 3 give "5 lb
         ' 3 oz". Text typed into Weight_lb_ozTextBox directly is replaced the next time a spinner
         ' is left.
-        Weight_lb_ozTextBox.Text = (a) + " lb " + (b) + " oz"
+        Weight_lb_ozTextBox.Text = Weight_lbNumericUpDown.Text + " lb " + Weight_ozNumericUpDown.Text + " oz"
     End Sub
 
     Private Sub Weight_ozNumericUpDown_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Weight_ozNumericUpDown.Leave
-        Dim a As String = ""
-        Dim b As String = ""
-
-        a = Weight_lbNumericUpDown.Text
-        b = Weight_ozNumericUpDown.Text
-
-        Weight_lb_ozTextBox.Text = (a) + " lb " + (b) + " oz"
+        Weight_lb_ozTextBox.Text = Weight_lbNumericUpDown.Text + " lb " + Weight_ozNumericUpDown.Text + " oz"
     End Sub
 
     Private Sub Weight_lb_ozTextBox_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Weight_lb_ozTextBox.Enter

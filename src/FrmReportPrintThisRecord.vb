@@ -7,7 +7,7 @@ Public Class FrmReportPrintThisRecord
 
     Private Sub FrmReportPrintThisRecord_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MainTableTableAdapter.Fill(Me.PrintThisRecordDataSet.MainTable)
-        RecnoToolStripTextBox.Text = CStr(g_printrec)  'populates the textbox with global variable sent from the datagridview
+        RecnoToolStripTextBox.Text = g_printrec  'populates the textbox with global variable sent from the datagridview
         ' Runs the lookup handler, which already refreshes the report.
         GetRecNoToolStripButton.PerformClick()
         ReportViewer1.RefreshReport()
