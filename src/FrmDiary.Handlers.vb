@@ -131,10 +131,9 @@ Partial Public Class FrmDiary
 
 
         ' Tide values are captured only when the box is not empty, so a blank box keeps the value
-        ' captured earlier. g_high carries the height of tide text and g_height the state of tide
-        ' text, and Button8 restores them in the same pairing, so keep the two in step.
-        If CheckBox3.Checked = True And Not (Me.Height_TideComboBox.Text = "") Then g_high = Me.Height_TideComboBox.Text
-        If CheckBox3.Checked = True And Not (Me.StatetidetextComboBox.Text = "") Then g_height = Me.StatetidetextComboBox.Text
+        ' captured earlier. Button8 restores them.
+        If CheckBox3.Checked = True And Not (Me.Height_TideComboBox.Text = "") Then g_tideheight = Me.Height_TideComboBox.Text
+        If CheckBox3.Checked = True And Not (Me.StatetidetextComboBox.Text = "") Then g_tidestate = Me.StatetidetextComboBox.Text
 
         If CheckBox3.Checked = True Then
             Button8.Visible = True
@@ -511,8 +510,8 @@ Partial Public Class FrmDiary
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        Me.Height_TideComboBox.Text = g_high
-        Me.StatetidetextComboBox.Text = g_height
+        Me.Height_TideComboBox.Text = g_tideheight
+        Me.StatetidetextComboBox.Text = g_tidestate
     End Sub
 
     Private Sub Weight_lbNumericUpDown_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Weight_lbNumericUpDown.Leave

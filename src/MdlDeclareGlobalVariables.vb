@@ -29,8 +29,8 @@ Module MdlDeclareGlobalVariables
     Public g_reclocation As String
     Public g_recnopaste As String
     Public g_baits As String
-    Public g_high As String
-    Public g_height As String
+    Public g_tideheight As String
+    Public g_tidestate As String
     Public g_speed As String
     Public g_direction As String
     Public g_state As String
