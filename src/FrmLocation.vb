@@ -68,9 +68,9 @@ Public Class FrmLocation
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         'This sub clears the imagebox and performs any necessary SQL commands to clear the bound database.
-        Dim my As String
-        my = MsgBox("If you click OK you will remove the image from the record, if you do not want to do this click CANCEL.", MsgBoxStyle.OkCancel)
-        If my = MsgBoxResult.Cancel Then Exit Sub
+        Dim answer As String
+        answer = MsgBox("If you click OK you will remove the image from the record, if you do not want to do this click CANCEL.", MsgBoxStyle.OkCancel)
+        If answer = MsgBoxResult.Cancel Then Exit Sub
         Try
             ' With no image this throws NullReferenceException, caught below.
             ImagePictureBox.Image.Dispose()

@@ -36,47 +36,47 @@ Module MdlReInstall
             ' Any other exception leaves the method with install.txt still in place.
             Try
                 ' BaitList.txt is probed at the root of A, C, D, E, F and H, in that order; G is
-                ' not checked. Any hit reaches relbait, and no hit skips to relbait2, so a missing
-                ' bait list never stops the database restore. The copy uses drivelet, not the
-                ' drive where the probe found the file, and is skipped when the chosen drive has
-                ' no bait list.
+                ' not checked. Any hit reaches CopyBaitList, and no hit skips to CopyDatabases, so
+                ' a missing bait list never stops the database restore. The copy uses drivelet,
+                ' not the drive where the probe found the file, and is skipped when the chosen
+                ' drive has no bait list.
                 Dim pathstring As String = "a:\BaitList.txt"
                 Dim fileexist As Boolean = System.IO.File.Exists(pathstring)
-                ' A hit on A falls through to relbait without a GoTo.
+                ' A hit on A falls through to CopyBaitList without a GoTo.
                 If fileexist = True Then
                 Else
                     pathstring = "c:\BaitList.txt"
                     fileexist = System.IO.File.Exists(pathstring)
                     If fileexist = True Then
-                        GoTo relbait
+                        GoTo CopyBaitList
                     End If
                     pathstring = "d:\BaitList.txt"
                     fileexist = System.IO.File.Exists(pathstring)
                     If fileexist = True Then
-                        GoTo relbait
+                        GoTo CopyBaitList
                     End If
                     pathstring = "e:\BaitList.txt"
                     fileexist = System.IO.File.Exists(pathstring)
                     If fileexist = True Then
-                        GoTo relbait
+                        GoTo CopyBaitList
                     End If
                     pathstring = "f:\BaitList.txt"
                     fileexist = System.IO.File.Exists(pathstring)
                     If fileexist = True Then
-                        GoTo relbait
+                        GoTo CopyBaitList
                     End If
                     pathstring = "h:\BaitList.txt"
                     fileexist = System.IO.File.Exists(pathstring)
                     If fileexist = True Then
-                        GoTo relbait
+                        GoTo CopyBaitList
                     End If
-                    GoTo relbait2
+                    GoTo CopyDatabases
                 End If
 ' Copies BaitList.txt from the chosen drive's root into a fixed folder under C:\Program Files,
 ' overwriting any copy there. This target does not follow AppDomain.CurrentDomain.BaseDirectory.
-relbait:
+CopyBaitList:
                 If Not System.IO.File.Exists(drivelet & ":\BaitList.txt") Then
-                    GoTo relbait2
+                    GoTo CopyDatabases
                 End If
                 If drivelet = "A" Then
                     Dim fromPath As String = "a:\BaitList.txt"
@@ -112,7 +112,7 @@ relbait:
 ' overwriting its target: AnglersDiary.mdf, AnglersDiary_log.ldf, Location.mdf, Location_log.ldf,
 ' Species.mdf, Species_log.ldf. A database file missing from the chosen drive stops the pass
 ' before any of them is copied. The next pass starts again from the probe.
-relbait2:
+CopyDatabases:
                 If Len(drivelet) = 1 AndAlso "ACDEFH".Contains(drivelet) AndAlso System.IO.Directory.Exists(drivelet & ":\") Then
                     For Each dbFile As String In New String() {"AnglersDiary.mdf", "AnglersDiary_log.ldf", "Location.mdf", "Location_log.ldf", "Species.mdf", "Species_log.ldf"}
                         If Not System.IO.File.Exists(drivelet & ":\" & dbFile) Then

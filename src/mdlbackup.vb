@@ -13,8 +13,8 @@ Module MdlBackup
         ' The backup runs only when backup.txt exists in the application's base directory. That
         ' file acts as a request flag. It is deleted on cancel and on success, so a later call
         ' returns at once until the file is created again.
-        Dim LogFile As String = System.AppDomain.CurrentDomain.BaseDirectory & "\backup.txt"
-        If System.IO.File.Exists(LogFile) = True Then
+        Dim FlagFile As String = System.AppDomain.CurrentDomain.BaseDirectory & "\backup.txt"
+        If System.IO.File.Exists(FlagFile) = True Then
         Else
             Exit Sub
         End If
@@ -31,8 +31,8 @@ Module MdlBackup
             ' the flag file is recreated.
             If drivelet = "EXIT" Then
 
-                LogFile = System.AppDomain.CurrentDomain.BaseDirectory & "\backup.txt"
-                System.IO.File.Delete(LogFile)
+                FlagFile = System.AppDomain.CurrentDomain.BaseDirectory & "\backup.txt"
+                System.IO.File.Delete(FlagFile)
                 Exit Sub
             End If
             ' Files are copied in a fixed order: BaitList.txt, AnglersDiary.mdf,
@@ -475,8 +475,8 @@ Module MdlBackup
 
         ' The flag is cleared only after every file has been copied, so an interrupted run leaves
         ' the request in place.
-        LogFile = System.AppDomain.CurrentDomain.BaseDirectory & "\backup.txt"
-        System.IO.File.Delete(LogFile)
+        FlagFile = System.AppDomain.CurrentDomain.BaseDirectory & "\backup.txt"
+        System.IO.File.Delete(FlagFile)
 
 
     End Sub
