@@ -22,10 +22,10 @@ Module MdlMonoForms
     Private ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
     ' Mono's grid notes in new_row_editing that the record its new-row line put in takes the line's
     ' place; PrepareEditingRow shows the line again.
-    Private ReadOnly Inside As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-    Private ReadOnly NewRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Inside)
-    Private ReadOnly PrepareEditingRow As Reflection.MethodInfo = GetType(DataGridView).GetMethod("PrepareEditingRow", Inside)
-    Private ReadOnly RemoveRow As Reflection.MethodInfo = GetType(DataGridViewRowCollection).GetMethod("RemoveInternal", Inside)
+    Private ReadOnly NonPublicInstance As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+    Private ReadOnly NewRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", NonPublicInstance)
+    Private ReadOnly PrepareEditingRow As Reflection.MethodInfo = GetType(DataGridView).GetMethod("PrepareEditingRow", NonPublicInstance)
+    Private ReadOnly RemoveRow As Reflection.MethodInfo = GetType(DataGridViewRowCollection).GetMethod("RemoveInternal", NonPublicInstance)
     ' What each binding last put into its control or took from it: a control whose value differs
     ' has been changed since, by the user or by the program.
     Private ReadOnly Shown As New Runtime.CompilerServices.ConditionalWeakTable(Of Binding, Runtime.CompilerServices.StrongBox(Of Object))

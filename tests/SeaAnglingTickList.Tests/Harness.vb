@@ -189,7 +189,7 @@ End Module
 
 ''' <summary>Small steps a user takes, done through the program's own controls.</summary>
 Public Module UserSteps
-    Private ReadOnly Inside As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+    Private ReadOnly NonPublicInstance As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
     ''' <summary>Types into a field and tabs out of it, so its binding takes the text.</summary>
     Public Sub Enter(box As Control, text As String)
@@ -200,7 +200,7 @@ Public Module UserSteps
 
     ''' <summary>Raises a control's own event (Click on a picture or label, Leave, Activated ...).</summary>
     Public Sub Raise(target As Object, eventName As String)
-        target.GetType().GetMethod("On" & eventName, Inside, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
+        target.GetType().GetMethod("On" & eventName, NonPublicInstance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
     End Sub
 
     ''' <summary>Opens FrmDiary as the start does, on the UI thread.</summary>

@@ -9,9 +9,9 @@ Public Class StartTests
     Public Sub StartMakesFrmDiaryTheMainFormAndItsLoadRunsThrough()
         OnUi(Sub()
                  Dim app As New MyApplication()
-                 Dim inside = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-                 GetType(MyApplication).GetMethod("OnCreateMainForm", inside).Invoke(app, Nothing)
-                 Assert.Same(MyProject.Forms.FrmDiary, GetType(MyApplication).GetProperty("MainForm", inside).GetValue(app))
+                 Dim nonPublicInstance = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                 GetType(MyApplication).GetMethod("OnCreateMainForm", nonPublicInstance).Invoke(app, Nothing)
+                 Assert.Same(MyProject.Forms.FrmDiary, GetType(MyApplication).GetProperty("MainForm", nonPublicInstance).GetValue(app))
                  MyProject.Forms.FrmDiary.Show()
                  Pump()
                  Dim diary = MyProject.Forms.FrmDiary
