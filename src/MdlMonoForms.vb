@@ -9,6 +9,7 @@
 '''   not move to the new record.
 ''' - An emptied date is parsed as 1 January 0001.
 ''' - A record changed under the current position (a new number after Save) is not shown again.
+''' - A list left with no records leaves the last record's values in the fields.
 ''' - A DataGridView does not show the rows of a refill. Its new-row line puts in a record as soon
 '''   as it is entered, two when entered from the last row or on a list with none, and keeps them
 '''   when left untyped. It adds a line each time its list reports a new record, which Mono's list
@@ -117,8 +118,18 @@ Module MdlMonoForms
         Next
     End Sub
 
-    ''' <summary>Shows the current record again when it changes under the window, leaving what was changed in it.</summary>
+    ''' <summary>
+    ''' Shows the current record again when it changes under the window, leaving what was changed in
+    ''' it; a list left with no records empties the fields, as .NET does.
+    ''' </summary>
     Private Sub ListChanged(ByVal form As Control, ByVal source As BindingSource, ByVal e As ComponentModel.ListChangedEventArgs)
+        If e.ListChangedType = ComponentModel.ListChangedType.Reset AndAlso source.Count = 0 Then
+            For Each b In BindingsOf(form, source)
+                Dim target = ComponentModel.TypeDescriptor.GetProperties(b.Control)(b.PropertyName)
+                If Not target.PropertyType.IsValueType Then target.SetValue(b.Control, Nothing)
+                Shown.GetOrCreateValue(b).Value = target.GetValue(b.Control)
+            Next
+        End If
         If e.ListChangedType <> ComponentModel.ListChangedType.ItemChanged OrElse e.NewIndex <> source.Position Then Exit Sub
         For Each b In BindingsOf(form, source)
             If Not Changed(b) Then b.ReadValue()
