@@ -72,40 +72,40 @@ Module MdlReInstall
                     End If
                     GoTo CopyDatabases
                 End If
-' Copies BaitList.txt from the chosen drive's root into a fixed folder under C:\Program Files,
-' overwriting any copy there. This target does not follow AppDomain.CurrentDomain.BaseDirectory.
+' Copies BaitList.txt from the chosen drive's root into the program's folder
+' (AppDomain.CurrentDomain.BaseDirectory), overwriting any copy there.
 CopyBaitList:
                 If Not System.IO.File.Exists(drivelet & ":\BaitList.txt") Then
                     GoTo CopyDatabases
                 End If
                 If drivelet = "A" Then
                     Dim fromPath As String = "a:\BaitList.txt"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\BaitList.txt"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\BaitList.txt"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "C" Then
                     Dim fromPath As String = "c:\BaitList.txt"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\BaitList.txt"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\BaitList.txt"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "D" Then
                     Dim fromPath As String = "d:\BaitList.txt"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\BaitList.txt"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\BaitList.txt"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "E" Then
                     Dim fromPath As String = "e:\BaitList.txt"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\BaitList.txt"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\BaitList.txt"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "F" Then
                     Dim fromPath As String = "f:\BaitList.txt"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\BaitList.txt"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\BaitList.txt"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "H" Then
                     Dim fromPath As String = "h:\BaitList.txt"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\BaitList.txt"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\BaitList.txt"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
 ' Always reached, whether or not the bait list was copied. Files go in this order, each
@@ -122,198 +122,197 @@ CopyDatabases:
                 End If
                 If drivelet = "A" Then
                     Dim fromPath As String = "a:\AnglersDiary.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\AnglersDiary.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "C" Then
                     Dim fromPath As String = "c:\AnglersDiary.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\AnglersDiary.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "D" Then
                     Dim fromPath As String = "d:\AnglersDiary.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\AnglersDiary.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "E" Then
                     Dim fromPath As String = "e:\AnglersDiary.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\AnglersDiary.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "F" Then
                     Dim fromPath As String = "f:\AnglersDiary.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\AnglersDiary.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "H" Then
                     Dim fromPath As String = "h:\AnglersDiary.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\AnglersDiary.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 ' Each .ldf is copied right after its .mdf. A failure between the two leaves the
                 ' data file new and the log file old.
                 If drivelet = "A" Then
                     Dim fromPath As String = "a:\AnglersDiary_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\AnglersDiary_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "C" Then
                     Dim fromPath As String = "c:\AnglersDiary_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\AnglersDiary_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "D" Then
                     Dim fromPath As String = "d:\AnglersDiary_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\AnglersDiary_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "E" Then
                     Dim fromPath As String = "e:\AnglersDiary_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\AnglersDiary_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "F" Then
                     Dim fromPath As String = "f:\AnglersDiary_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\AnglersDiary_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "H" Then
                     Dim fromPath As String = "h:\AnglersDiary_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\AnglersDiary_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "A" Then
                     Dim fromPath As String = "a:\Location.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Location.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Location.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "C" Then
                     Dim fromPath As String = "c:\Location.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Location.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Location.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "D" Then
                     Dim fromPath As String = "d:\Location.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Location.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Location.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "E" Then
                     Dim fromPath As String = "e:\Location.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Location.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Location.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "F" Then
                     Dim fromPath As String = "f:\Location.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Location.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Location.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "H" Then
                     Dim fromPath As String = "h:\Location.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Location.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Location.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "A" Then
                     Dim fromPath As String = "a:\Location_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Location_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Location_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "C" Then
                     Dim fromPath As String = "c:\Location_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Location_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Location_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "D" Then
                     Dim fromPath As String = "d:\Location_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Location_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Location_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "E" Then
                     Dim fromPath As String = "e:\Location_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Location_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Location_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "F" Then
                     Dim fromPath As String = "f:\Location_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Location_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Location_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "H" Then
                     Dim fromPath As String = "h:\Location_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Location_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Location_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "A" Then
                     Dim fromPath As String = "a:\Species.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Species.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Species.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "C" Then
                     Dim fromPath As String = "c:\Species.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Species.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Species.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "D" Then
                     Dim fromPath As String = "d:\Species.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Species.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Species.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "E" Then
                     Dim fromPath As String = "e:\Species.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Species.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Species.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "F" Then
                     Dim fromPath As String = "f:\Species.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Species.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Species.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 If drivelet = "H" Then
                     Dim fromPath As String = "h:\Species.mdf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Species.mdf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Species.mdf"
                     System.IO.File.Copy(fromPath, toPath, True)
                 End If
                 ' Exit Do sits only on this last copy, so the loop ends only after all six
                 ' database files from one drive are in place.
                 If drivelet = "A" Then
                     Dim fromPath As String = "a:\Species_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Species_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Species_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                     Exit Do
                 End If
                 If drivelet = "C" Then
                     Dim fromPath As String = "c:\Species_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Species_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Species_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                     Exit Do
                 End If
                 If drivelet = "D" Then
                     Dim fromPath As String = "d:\Species_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Species_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Species_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                     Exit Do
                 End If
                 If drivelet = "E" Then
                     Dim fromPath As String = "e:\Species_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Species_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Species_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                     Exit Do
                 End If
                 If drivelet = "F" Then
                     Dim fromPath As String = "f:\Species_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Species_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Species_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                     Exit Do
                 End If
                 If drivelet = "H" Then
                     Dim fromPath As String = "h:\Species_log.ldf"
-                    Dim toPath As String = "C:\Program Files\Example Vendor\Anglers Diary\Species_log.ldf"
+                    Dim toPath As String = AppDomain.CurrentDomain.BaseDirectory + "\Species_log.ldf"
                     System.IO.File.Copy(fromPath, toPath, True)
                     Exit Do
                 End If
 
             Catch dirnotfoundException As DirectoryNotFoundException
-                ' Raised when the chosen drive or a folder on either path does not exist,
-                ' including the install folder under C:\Program Files.
+                ' Raised when the chosen drive or a folder on either path does not exist.
                 MsgBox("!!CANNOT FIND THIS DRIVE ON YOUR SYSTEM!!, Try again with another drive letter")
             Catch e As UnauthorizedAccessException
                 ' Raised when the source or target cannot be accessed. Writing into C:\Program

@@ -44,7 +44,7 @@ Module MdlBackup
                 If drivelet = "A" Then
 
                     Dim SourceFile As String =
-                               "C:\Program Files\Example Vendor\Anglers Diary\BaitList.txt"
+                               System.AppDomain.CurrentDomain.BaseDirectory & "\BaitList.txt"
                     Dim DestFile As String = "a:\BaitList.txt"
                     ' Overwrite is True, so an older backup already in the drive root is replaced
                     ' without asking.
@@ -56,7 +56,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\BaitList.txt"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\BaitList.txt"
                     Dim DestFile As String = "c:\BaitList.txt"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -66,7 +66,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\BaitList.txt"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\BaitList.txt"
                     Dim DestFile As String = "d:\BaitList.txt"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -76,7 +76,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                            "C:\Program Files\Example Vendor\Anglers Diary\BaitList.txt"
+                            System.AppDomain.CurrentDomain.BaseDirectory & "\BaitList.txt"
                     Dim DestFile As String = "e:\BaitList.txt"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -86,7 +86,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\BaitList.txt"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\BaitList.txt"
                     Dim DestFile As String = "f:\BaitList.txt"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -96,7 +96,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\BaitList.txt"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\BaitList.txt"
                     Dim DestFile As String = "h:\BaitList.txt"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -105,7 +105,7 @@ Module MdlBackup
                 If drivelet = "A" Then
 
                     Dim SourceFile As String =
-                        "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary.mdf"
+                        System.AppDomain.CurrentDomain.BaseDirectory & "\AnglersDiary.mdf"
                     Dim DestFile As String = "a:\AnglersDiary.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -115,7 +115,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary.mdf"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\AnglersDiary.mdf"
                     Dim DestFile As String = "c:\AnglersDiary.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -125,7 +125,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary.mdf"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\AnglersDiary.mdf"
                     Dim DestFile As String = "d:\AnglersDiary.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -135,7 +135,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                           "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary.mdf"
+                           System.AppDomain.CurrentDomain.BaseDirectory & "\AnglersDiary.mdf"
                     Dim DestFile As String = "e:\AnglersDiary.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -145,7 +145,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary.mdf"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\AnglersDiary.mdf"
                     Dim DestFile As String = "f:\AnglersDiary.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -155,7 +155,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary.mdf"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\AnglersDiary.mdf"
                     Dim DestFile As String = "h:\AnglersDiary.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -164,7 +164,7 @@ Module MdlBackup
                 If drivelet = "A" Then
 
                     Dim SourceFile As String =
-                        "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary_log.ldf"
+                        System.AppDomain.CurrentDomain.BaseDirectory & "\AnglersDiary_log.ldf"
                     Dim DestFile As String = "a:\AnglersDiary_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -174,7 +174,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary_log.ldf"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\AnglersDiary_log.ldf"
                     Dim DestFile As String = "c:\AnglersDiary_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -184,7 +184,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                        "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary_log.ldf"
+                        System.AppDomain.CurrentDomain.BaseDirectory & "\AnglersDiary_log.ldf"
                     Dim DestFile As String = "d:\AnglersDiary_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -194,7 +194,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary_log.ldf"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\AnglersDiary_log.ldf"
                     Dim DestFile As String = "e:\AnglersDiary_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -204,7 +204,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                    "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary_log.ldf"
+                    System.AppDomain.CurrentDomain.BaseDirectory & "\AnglersDiary_log.ldf"
                     Dim DestFile As String = "f:\AnglersDiary_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -214,7 +214,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\AnglersDiary_log.ldf"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\AnglersDiary_log.ldf"
                     Dim DestFile As String = "H:\AnglersDiary_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -223,7 +223,7 @@ Module MdlBackup
                 If drivelet = "A" Then
 
                     Dim SourceFile As String =
-                         "C:\Program Files\Example Vendor\Anglers Diary\Location.mdf"
+                         System.AppDomain.CurrentDomain.BaseDirectory & "\Location.mdf"
                     Dim DestFile As String = "a:\Location.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -233,7 +233,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\Location.mdf"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\Location.mdf"
                     Dim DestFile As String = "c:\Location.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -243,7 +243,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\Location.mdf"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\Location.mdf"
                     Dim DestFile As String = "d:\Location.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -253,7 +253,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                           "C:\Program Files\Example Vendor\Anglers Diary\Location.mdf"
+                           System.AppDomain.CurrentDomain.BaseDirectory & "\Location.mdf"
                     Dim DestFile As String = "e:\Location.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -263,7 +263,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\Location.mdf"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\Location.mdf"
                     Dim DestFile As String = "f:\Location.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -273,7 +273,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\Location.mdf"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\Location.mdf"
                     Dim DestFile As String = "h:\Location.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -282,7 +282,7 @@ Module MdlBackup
                 If drivelet = "A" Then
 
                     Dim SourceFile As String =
-                    "C:\Program Files\Example Vendor\Anglers Diary\Location_log.ldf"
+                    System.AppDomain.CurrentDomain.BaseDirectory & "\Location_log.ldf"
                     Dim DestFile As String = "a:\Location_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -292,7 +292,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                    "C:\Program Files\Example Vendor\Anglers Diary\Location_log.ldf"
+                    System.AppDomain.CurrentDomain.BaseDirectory & "\Location_log.ldf"
                     Dim DestFile As String = "c:\Location_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -302,7 +302,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                 "C:\Program Files\Example Vendor\Anglers Diary\Location_log.ldf"
+                 System.AppDomain.CurrentDomain.BaseDirectory & "\Location_log.ldf"
                     Dim DestFile As String = "d:\Location_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -312,7 +312,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                    "C:\Program Files\Example Vendor\Anglers Diary\Location_log.ldf"
+                    System.AppDomain.CurrentDomain.BaseDirectory & "\Location_log.ldf"
                     Dim DestFile As String = "e:\Location_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -322,7 +322,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                    "C:\Program Files\Example Vendor\Anglers Diary\Location_log.ldf"
+                    System.AppDomain.CurrentDomain.BaseDirectory & "\Location_log.ldf"
                     Dim DestFile As String = "f:\Location_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -332,7 +332,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                    "C:\Program Files\Example Vendor\Anglers Diary\Location_log.ldf"
+                    System.AppDomain.CurrentDomain.BaseDirectory & "\Location_log.ldf"
                     Dim DestFile As String = "H:\Location_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -341,7 +341,7 @@ Module MdlBackup
                 If drivelet = "A" Then
 
                     Dim SourceFile As String =
-                     "C:\Program Files\Example Vendor\Anglers Diary\Species.mdf"
+                     System.AppDomain.CurrentDomain.BaseDirectory & "\Species.mdf"
                     Dim DestFile As String = "a:\Species.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -351,7 +351,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\Species.mdf"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\Species.mdf"
                     Dim DestFile As String = "c:\Species.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -361,7 +361,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\Species.mdf"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\Species.mdf"
                     Dim DestFile As String = "d:\Species.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -371,7 +371,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                   "C:\Program Files\Example Vendor\Anglers Diary\Species.mdf"
+                   System.AppDomain.CurrentDomain.BaseDirectory & "\Species.mdf"
                     Dim DestFile As String = "e:\Species.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -381,7 +381,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                      "C:\Program Files\Example Vendor\Anglers Diary\Species.mdf"
+                      System.AppDomain.CurrentDomain.BaseDirectory & "\Species.mdf"
                     Dim DestFile As String = "f:\Species.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -391,7 +391,7 @@ Module MdlBackup
 
 
                     Dim SourceFile As String =
-                  "C:\Program Files\Example Vendor\Anglers Diary\Species.mdf"
+                  System.AppDomain.CurrentDomain.BaseDirectory & "\Species.mdf"
                     Dim DestFile As String = "h:\Species.mdf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
 
@@ -404,7 +404,7 @@ Module MdlBackup
                 If drivelet = "A" Then
 
                     Dim SourceFile As String =
-                     "C:\Program Files\Example Vendor\Anglers Diary\Species_log.ldf"
+                     System.AppDomain.CurrentDomain.BaseDirectory & "\Species_log.ldf"
                     Dim DestFile As String = "a:\Species_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
                     Exit Do
@@ -413,7 +413,7 @@ Module MdlBackup
                 If drivelet = "C" Then
 
                     Dim SourceFile As String =
-                     "C:\Program Files\Example Vendor\Anglers Diary\Species_log.ldf"
+                     System.AppDomain.CurrentDomain.BaseDirectory & "\Species_log.ldf"
                     Dim DestFile As String = "c:\Species_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
                     Exit Do
@@ -421,7 +421,7 @@ Module MdlBackup
                 If drivelet = "D" Then
 
                     Dim SourceFile As String =
-                    "C:\Program Files\Example Vendor\Anglers Diary\Species_log.ldf"
+                    System.AppDomain.CurrentDomain.BaseDirectory & "\Species_log.ldf"
                     Dim DestFile As String = "d:\Species_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
                     Exit Do
@@ -429,7 +429,7 @@ Module MdlBackup
                 If drivelet = "E" Then
 
                     Dim SourceFile As String =
-                     "C:\Program Files\Example Vendor\Anglers Diary\Species_log.ldf"
+                     System.AppDomain.CurrentDomain.BaseDirectory & "\Species_log.ldf"
                     Dim DestFile As String = "e:\Species_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
                     Exit Do
@@ -437,7 +437,7 @@ Module MdlBackup
                 If drivelet = "F" Then
 
                     Dim SourceFile As String =
-                    "C:\Program Files\Example Vendor\Anglers Diary\Species_log.ldf"
+                    System.AppDomain.CurrentDomain.BaseDirectory & "\Species_log.ldf"
                     Dim DestFile As String = "f:\Species_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
                     Exit Do
@@ -445,7 +445,7 @@ Module MdlBackup
                 If drivelet = "H" Then
 
                     Dim SourceFile As String =
-                     "C:\Program Files\Example Vendor\Anglers Diary\Species_log.ldf"
+                     System.AppDomain.CurrentDomain.BaseDirectory & "\Species_log.ldf"
                     Dim DestFile As String = "H:\Species_log.ldf"
                     System.IO.File.Copy(SourceFile, DestFile, True)
                     Exit Do

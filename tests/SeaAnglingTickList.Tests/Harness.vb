@@ -2,15 +2,15 @@
 
 ''' <summary>
 ''' Joins the tests to the program as it runs: one UI thread for every window (My.Forms keeps
-''' its default instances per thread), the SQL Server stand-in on a free port, and a working
-''' folder laid out as the Windows disk that the backup and re-install modules name.
+''' its default instances per thread), the SQL Server stand-in on a free port with the program's
+''' folder (the domain's base, not C:\Program Files) as its data folder, and a working folder that
+''' holds the drives that the backup and re-install modules name.
 ''' Message boxes are answered with MessageAnswer and their texts kept in Messages.
 ''' </summary>
 Public Module Harness
     Public ReadOnly Messages As New List(Of String)
     Public MessageAnswer As DialogResult = DialogResult.OK
     Private work As String
-    Private ProgramFolder As String
     Private ReadOnly programBin As String = AppDomain.CurrentDomain.BaseDirectory
     Private uiControl As Control
     Private ReadOnly polls As New List(Of Timer)
@@ -19,13 +19,11 @@ Public Module Harness
     Private Sub Start()
         If uiControl IsNot Nothing Then Return
         work = Path.Combine(Path.GetTempPath(), "anglers-" & Guid.NewGuid().ToString("N"))
-        ProgramFolder = Path.Combine(work, "C:", "Program Files", "Example Vendor", "Anglers Diary")
-        Directory.CreateDirectory(ProgramFolder)
+        Directory.CreateDirectory(work)
         Environment.CurrentDirectory = work
-        For Each name In {"backup.txt", "install.txt", "define1.txt", "define2.txt"}
+        For Each name In {"backup.txt", "install.txt", "define1.txt", "define2.txt", "AnglersDiary.mdf", "AnglersDiary_log.ldf", "Species.mdf", "Species_log.ldf", "Location.mdf", "Location_log.ldf"}
             File.Delete(Path.Combine(programBin, name))
         Next
-        File.Copy(Path.Combine(programBin, "baitList.txt"), Path.Combine(ProgramFolder, "BaitList.txt"))
 
         Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         listener.Start()
@@ -37,7 +35,7 @@ Public Module Harness
         Loop
         Dim dll = Path.Combine(root, "stubs/SqlServerStandIn/bin/Release/net10.0/SqlServerStandIn.dll")
         Dim scripts = String.Join(" ", {"AnglersDiary", "Species", "Location"}.Select(Function(n) """" & Path.Combine(programBin, n & ".sql") & """"))
-        standIn = Process.Start(New ProcessStartInfo("dotnet", $"""{dll}"" {port} ""{ProgramFolder}"" {scripts}") With {
+        standIn = Process.Start(New ProcessStartInfo("dotnet", $"""{dll}"" {port} ""{programBin}"" {scripts}") With {
             .UseShellExecute = False, .RedirectStandardOutput = True})
         Do
             Dim line = standIn.StandardOutput.ReadLine()
@@ -79,7 +77,7 @@ Public Module Harness
             End Sub))
     End Sub
 
-    ''' <summary>The program folder of the tests' run (the domain's base): baitList.txt, define1.txt, backup.txt ...</summary>
+    ''' <summary>The program folder of the tests' run (the domain's base): baitList.txt, define1.txt, backup.txt, the databases ...</summary>
     Public ReadOnly Property Bin As String
         Get
             Start()
@@ -87,7 +85,7 @@ Public Module Harness
         End Get
     End Property
 
-    ''' <summary>The working folder, laid out as the Windows disk: C:/Program Files/... and drive folders.</summary>
+    ''' <summary>The working folder: the drive folders such as d:.</summary>
     Public ReadOnly Property WorkFolder As String
         Get
             Start()
